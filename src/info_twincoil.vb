@@ -1,0 +1,6 @@
+''' <summary>
+''' Information page; its picture and text come from designer resources.
+''' </summary>
+Public Class info_twincoil
+
+End Class
