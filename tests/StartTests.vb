@@ -1,0 +1,18 @@
+Public Class StartTests
+    <Fact>
+    Public Sub Start_opent_werkblad_en_grafiek_met_vochtlijnen()
+        Dim hoofd = StartProgramma()
+        Try
+            Assert.Equal(str_versie, hoofd.Text)
+            Dim kinderen = hoofd.MdiChildren
+            Assert.Equal(2, kinderen.Length)
+            Assert.Contains(kinderen, Function(f) TypeOf f Is werkblad)
+            Dim g As grafiek = kinderen.First(Function(f) TypeOf f Is grafiek)
+            Dim labels = g.Zg1.GraphPane.CurveList.Select(Function(c) c.Label.Text).ToList()
+            Assert.Equal(Enumerable.Range(1, 20).Select(Function(i) (i * 5).ToString()).OrderBy(Function(s) CInt(s)), labels.OrderBy(Function(s) CInt(s)))
+            Assert.Contains("1013 mBar", g.Zg1.GraphPane.Title.Text)
+        Finally
+            hoofd.Close()
+        End Try
+    End Sub
+End Class
