@@ -842,6 +842,9 @@ Partial Public Class Form4
                                 .enthalpie)
 
                 End With
+                ' Index 3 requires at least four items in Cbo_unit5. It is chosen first, so that
+                ' the bar has the humidifier's range before its value is set.
+                Cbo_unit5.SelectedIndex = 3
                 With obj_munit5b
                     ' 10 / 10 gives waarde 1.0, shown as "1 g/Kg".
                     hsb_unit5_w.Value = 10
@@ -855,8 +858,6 @@ Partial Public Class Form4
                 fra_wtw_1.Text = hsb_wtw_1.Value & "% "
                 wtw_rendement_2 = hsb_wtw_2.Value
                 fra_wtw_2.Text = hsb_wtw_2.Value & "% "
-                ' Index 3 requires at least four items in Cbo_unit5.
-                Cbo_unit5.SelectedIndex = 3
 
                 ' obj_wtw_a.waarde was set to 5.0 above, so obj_munit2b.temp becomes 5.0.
                 obj_munit2b.temp = obj_wtw_a.waarde
