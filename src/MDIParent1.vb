@@ -115,10 +115,12 @@ Public Class MDIParent1
     Private Sub MDIParent1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.Text = str_versie
 
-        Dim ChildForm As New werkblad
+        ' The first pair are the default instances, so that OpenFile and Save As, which call
+        ' werkblad and grafiek through the class names, work on the windows on screen.
+        Dim ChildForm As werkblad = My.Forms.werkblad
         ChildForm.MdiParent = Me
         ChildForm.Show()
-        Dim ChildForm2 As New grafiek
+        Dim ChildForm2 As grafiek = My.Forms.grafiek
         ChildForm2.MdiParent = Me
         ChildForm2.Show()
 

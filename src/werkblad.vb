@@ -81,7 +81,7 @@ Public Class werkblad
         End If
 
 
-        If nieuw_punt_teller <> punt_teller Then
+        If nieuw_punt_teller <> punt_teller Or flag_vul_nieuw_punt Then
             Select Case nieuw_punt_teller
                 Case 0
                     eenheden()
@@ -298,7 +298,7 @@ Public Class werkblad
 
     End Sub
 
-    Private Sub DataGridView1_RowHeaderMouseClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs)
+    Private Sub DataGridView1_RowHeaderMouseClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs) Handles DataGridView1.RowHeaderMouseClick
         ' delete row
         ' record aanklikken
 
