@@ -14,12 +14,31 @@ Module Helpers
 
     ''' <summary>The main form as the program's own startup makes it, shown.</summary>
     Public Function StartProgramma() As MDIParent1
+        ' the module's values as a new process has them
+        punt_teller = 0 : oud_punt_teller = -1 : nieuw_punt_teller = 0
+        hoogte = 0 : luchtdruk = 1013 : ld = luchtdruk / 10
+        flag_loadfile = False : flag_maak_nieuw_punt = False : flag_vul_nieuw_punt = False
+        flag_verwijder_row = False : flag_load_vul_nieuw_punt = False
         Dim app As Object = Activator.CreateInstance(GetType(MDIParent1).Assembly.GetType("mollier_v343.My.MyApplication"), True)
         Roep(app, "OnCreateMainForm")
         Dim hoofd As MDIParent1 = GetType(ApplicationServices.WindowsFormsApplicationBase).GetProperty("MainForm", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(app)
         hoofd.Show()
         Application.DoEvents()
         Return hoofd
+    End Function
+
+    ''' <summary>Clicks the diagram at a point of the humidity line with that label.</summary>
+    Public Sub KlikOpLijn(ByVal g As grafiek, ByVal lijn As String, ByVal index As Integer)
+        Dim muis = Plek(g, lijn, index)
+        Roep(g.Zg1, "OnMouseDown", muis)
+        Roep(g.Zg1, "OnMouseUp", muis)
+    End Sub
+
+    ''' <summary>The mouse at a point of the humidity line with that label.</summary>
+    Public Function Plek(ByVal g As grafiek, ByVal lijn As String, ByVal index As Integer) As MouseEventArgs
+        Dim punt = g.Zg1.GraphPane.CurveList.First(Function(c) c.Label.Text = lijn).Points(index)
+        Dim p = g.Zg1.GraphPane.GeneralTransform(punt.X, punt.Y, ZedGraph.CoordType.AxisXYScale)
+        Return New MouseEventArgs(MouseButtons.Left, 1, CInt(p.X), CInt(p.Y), 0)
     End Function
 
     ''' <summary>Moves a bar as the user does: its value, then its Scroll event.</summary>
@@ -40,3 +59,56 @@ Module Helpers
         Return Val(c.Text)
     End Function
 End Module
+
+''' <summary>
+''' Answers the modal windows the program opens (message boxes, file dialogs), one after the
+''' other, from a timer that runs inside their modal loop.
+''' </summary>
+Public Class Antwoorden
+    Implements IDisposable
+    Private ReadOnly wachtrij As Queue(Of Func(Of Boolean))
+    Private WithEvents klok As New Timer With {.Interval = 100}
+
+    Public Sub New(ParamArray antwoorden() As Func(Of Boolean))
+        wachtrij = New Queue(Of Func(Of Boolean))(antwoorden)
+        klok.Start()
+    End Sub
+
+    Public ReadOnly Property Over As Integer
+        Get
+            Return wachtrij.Count
+        End Get
+    End Property
+
+    Private Sub klok_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles klok.Tick
+        If wachtrij.Count > 0 AndAlso wachtrij.Peek()() Then wachtrij.Dequeue()
+    End Sub
+
+    Public Shared Function Melding(ByVal antwoord As DialogResult) As Func(Of Boolean)
+        Return Function()
+                   For Each f As Form In Application.OpenForms
+                       If f.GetType().Name.Contains("MessageBox") AndAlso f.Visible Then
+                           f.DialogResult = antwoord
+                           Return True
+                       End If
+                   Next
+                   Return False
+               End Function
+    End Function
+
+    Public Shared Function Bestand(ByVal dialoog As FileDialog, ByVal pad As String) As Func(Of Boolean)
+        Return Function()
+                   Dim form As Form = GetType(CommonDialog).GetField("form", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(dialoog)
+                   If form Is Nothing OrElse Not form.Visible Then Return False
+                   Dim naam As ComboBox = GetType(FileDialog).GetField("fileNameComboBox", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(dialoog)
+                   Dim knop As Button = GetType(FileDialog).GetField("openSaveButton", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(dialoog)
+                   naam.Text = pad
+                   knop.PerformClick()
+                   Return True
+               End Function
+    End Function
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        klok.Dispose()
+    End Sub
+End Class
