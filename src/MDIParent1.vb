@@ -195,9 +195,10 @@ Public Class MDIParent1
 
     End Function
     Private Sub PrintGraphic(ByVal sender As Object, ByVal ev As System.Drawing.Printing.PrintPageEventArgs)
-        ' Stretches the capture to the printable area without keeping its aspect ratio, and always
-        ' prints it on a single page.
-        ev.Graphics.DrawImage(Me.PictureBox1.Image, ev.Graphics.VisibleClipBounds)
+        ' Stretches the capture to the page within its margins without keeping its aspect ratio,
+        ' and always prints it on a single page. (Mono gives a printer's Graphics an empty
+        ' VisibleClipBounds, which printed a blank page.)
+        ev.Graphics.DrawImage(Me.PictureBox1.Image, ev.MarginBounds)
 
         ev.HasMorePages = False
     End Sub

@@ -84,10 +84,14 @@ Public Class Antwoorden
         If wachtrij.Count > 0 AndAlso wachtrij.Peek()() Then wachtrij.Dequeue()
     End Sub
 
+    ''' <summary>The text of the last message box answered (Mono's message box form holds it).</summary>
+    Public Shared LaatsteMelding As String
+
     Public Shared Function Melding(ByVal antwoord As DialogResult) As Func(Of Boolean)
         Return Function()
                    For Each f As Form In Application.OpenForms
                        If f.GetType().Name.Contains("MessageBox") AndAlso f.Visible Then
+                           LaatsteMelding = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(f)
                            f.DialogResult = antwoord
                            Return True
                        End If
