@@ -68,6 +68,7 @@ Public Class Antwoorden
     Implements IDisposable
     Private ReadOnly wachtrij As Queue(Of Func(Of Boolean))
     Private WithEvents klok As New Timer With {.Interval = 100}
+    Private tikken As Integer
 
     Public Sub New(ParamArray antwoorden() As Func(Of Boolean))
         wachtrij = New Queue(Of Func(Of Boolean))(antwoorden)
@@ -81,7 +82,14 @@ Public Class Antwoorden
     End Property
 
     Private Sub klok_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles klok.Tick
-        If wachtrij.Count > 0 AndAlso wachtrij.Peek()() Then wachtrij.Dequeue()
+        If wachtrij.Count > 0 AndAlso wachtrij.Peek()() Then wachtrij.Dequeue() : tikken = 0
+        ' a window nobody answers within 20 s is cancelled, so that the test fails instead of hanging
+        tikken += 1
+        If tikken > 200 Then
+            For Each f In Application.OpenForms.Cast(Of Form)().Where(Function(v) v.Modal).ToList()
+                f.DialogResult = DialogResult.Cancel
+            Next
+        End If
     End Sub
 
     ''' <summary>The text of the last message box answered (Mono's message box form holds it).</summary>
