@@ -99,7 +99,7 @@ Partial Public Class Form4
         lbl_klep_servo.Text = (100 - hsb_kleppen.Value) & "%"
         lbl_wtw_waarde.Text = wtw_rendement
         Lbl_UNIT6a_T.Text = hsb_unit6_t.Value / 10 & " 'C"
-        Lbl_UNIT6a_rv.Text = hsb_unit6_rv.Value / 10 & " 'C"
+        Lbl_UNIT6a_rv.Text = hsb_unit6_rv.Value & " %"
 
 
         qm_toev = (hsb_flow.Value / 10)

@@ -71,6 +71,7 @@ Public Class Form4Tests
     Public Sub Retourlucht_temperatuur_en_vocht()
         Dim f = Open()
         Try
+            Assert.Equal("50 %", f.Lbl_UNIT6a_rv.Text)
             Schuif(f.hsb_unit6_t, 220)
             Schuif(f.hsb_unit6_rv, 60)
             Assert.Equal("60 %", f.Lbl_UNIT6a_rv.Text)
