@@ -316,6 +316,13 @@ Public Class werkblad
             End If
         End If
     End Sub
+    ' Mono's DataGridView never raises RowHeaderMouseClick; a click on a row header is passed on here.
+    Private Sub DataGridView1_MouseClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles DataGridView1.MouseClick
+        Dim hit As DataGridView.HitTestInfo = DataGridView1.HitTest(e.X, e.Y)
+        If Type.GetType("Mono.Runtime") IsNot Nothing And hit.Type = DataGridViewHitTestType.RowHeader Then
+            DataGridView1_RowHeaderMouseClick(sender, New DataGridViewCellMouseEventArgs(-1, hit.RowIndex, e.X, e.Y, e))
+        End If
+    End Sub
     Sub save_file()
 
         Dim String_1, String_2, String_3, String_4, String_5, String_6, String_7, String_8, String_9 As String

@@ -134,7 +134,8 @@ Public Class WerkbladTests
             Punt("50", 200)
             Punt("80", 200)
             Using a As New Antwoorden(Antwoorden.Melding(DialogResult.Yes), Antwoorden.Melding(DialogResult.Yes))
-                Roep(w.DataGridView1, "OnRowHeaderMouseClick", New DataGridViewCellMouseEventArgs(-1, 2, 5, 5, New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0)))
+                Dim r As Drawing.Rectangle = w.DataGridView1.GetRowDisplayRectangle(2, False)
+                Roep(w.DataGridView1, "OnMouseClick", New MouseEventArgs(MouseButtons.Left, 1, w.DataGridView1.RowHeadersWidth \ 2, r.Y + r.Height \ 2, 0))
             End Using
             Assert.Null(tabellen(2).N)
             Assert.True(flag_maak_nieuw_punt)
