@@ -46,6 +46,23 @@ Public Class Form4Tests
     End Sub
 
     <Fact>
+    Public Sub Print_screen_drukt_het_venster_af()
+        Dim hoofd = StartProgramma()
+        Dim voor = Pdfs()
+        Try
+            hoofd.MixedAirUnitsToolStripMenuItem.PerformClick()
+            Dim f4 = Application.OpenForms.OfType(Of Form4)().Single(Function(f) f.GetType() Is GetType(Form4))
+            Application.DoEvents()
+            f4.Btn_print_screen.PerformClick()
+            ' a blank page is about 1 kB, one with the capture on it tens of kB
+            Assert.True(NieuwePdfGrootte(voor) > 10000)
+            f4.Close()
+        Finally
+            hoofd.Close()
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub Buitenlucht_temperatuur_vocht_en_hoogte()
         Dim f = Open()
         Try

@@ -1,4 +1,5 @@
 Imports System.Reflection
+Imports System.Linq
 Imports Microsoft.VisualBasic
 
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
@@ -25,6 +26,25 @@ Module Helpers
         hoofd.Show()
         Application.DoEvents()
         Return hoofd
+    End Function
+
+    ''' <summary>The PDFs the stand-in printer has put in ~/PDF so far.</summary>
+    Public Function Pdfs() As String()
+        Dim map = IO.Path.Combine(Environment.GetEnvironmentVariable("HOME"), "PDF")
+        Return If(IO.Directory.Exists(map), IO.Directory.GetFiles(map), New String() {})
+    End Function
+
+    ''' <summary>Waits for the one PDF that is not among those before and gives its size.</summary>
+    Public Function NieuwePdfGrootte(ByVal voor As String()) As Long
+        Dim nieuw As String() = {}
+        For i = 1 To 60
+            nieuw = Pdfs().Except(voor).ToArray()
+            If nieuw.Length > 0 Then Exit For
+            Threading.Thread.Sleep(500)
+        Next
+        Assert.Single(nieuw)
+        Threading.Thread.Sleep(1000)
+        Return New IO.FileInfo(nieuw(0)).Length
     End Function
 
     ''' <summary>Clicks the diagram at a point of the humidity line with that label.</summary>

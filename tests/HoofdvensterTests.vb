@@ -75,22 +75,13 @@ Public Class HoofdvensterTests
     <Fact>
     Public Sub Afdrukken_drukt_de_schermafdruk_af()
         Dim hoofd = StartProgramma()
-        Dim map = IO.Path.Combine(Environment.GetEnvironmentVariable("HOME"), "PDF")
-        Dim voor = If(IO.Directory.Exists(map), IO.Directory.GetFiles(map), New String() {})
+        Dim voor = Pdfs()
         Try
             hoofd.PrintToolStripMenuItem.PerformClick()
             Dim beeld = hoofd.PictureBox1.Image
             Assert.Equal(SystemInformation.VirtualScreen.Size, beeld.Size)
-            Dim nieuw As String() = {}
-            For i = 1 To 60
-                If IO.Directory.Exists(map) Then nieuw = IO.Directory.GetFiles(map).Except(voor).ToArray()
-                If nieuw.Length > 0 Then Exit For
-                Threading.Thread.Sleep(500)
-            Next
-            Assert.Single(nieuw)
-            Threading.Thread.Sleep(1000)
             ' a blank page is about 1 kB, one with the capture on it tens of kB
-            Assert.True(New IO.FileInfo(nieuw(0)).Length > 10000)
+            Assert.True(NieuwePdfGrootte(voor) > 10000)
         Finally
             hoofd.Close()
         End Try
