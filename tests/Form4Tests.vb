@@ -13,6 +13,12 @@ Public Class Form4Tests
         Return f
     End Function
 
+    ''' <summary>View > Mixed Air Units in the started program, and the Form4 it opens.</summary>
+    Private Shared Function OpenUitMenu(ByVal hoofd As MDIParent1) As Form4
+        hoofd.MixedAirUnitsToolStripMenuItem.PerformClick()
+        Return Application.OpenForms.OfType(Of Form4)().Single(Function(f) f.GetType() Is GetType(Form4))
+    End Function
+
     Private Shared Sub Reken(ByVal f As Form4)
         Tik(f.Timer1, 3)
         Tik(f.Timer2)
@@ -31,8 +37,7 @@ Public Class Form4Tests
     Public Sub Menu_opent_mixed_air_units_en_air_units()
         Dim hoofd = StartProgramma()
         Try
-            hoofd.MixedAirUnitsToolStripMenuItem.PerformClick()
-            Dim f4 = Application.OpenForms.OfType(Of Form4)().Single(Function(f) f.GetType() Is GetType(Form4))
+            Dim f4 = OpenUitMenu(hoofd)
             Assert.Equal(700, f4.Height)
             Assert.StartsWith(str_versie & "Mixed_air_units", f4.Text)
             hoofd.AirUnitsToolStripMenuItem.PerformClick()
@@ -50,8 +55,7 @@ Public Class Form4Tests
         Dim hoofd = StartProgramma()
         Dim voor = Pdfs()
         Try
-            hoofd.MixedAirUnitsToolStripMenuItem.PerformClick()
-            Dim f4 = Application.OpenForms.OfType(Of Form4)().Single(Function(f) f.GetType() Is GetType(Form4))
+            Dim f4 = OpenUitMenu(hoofd)
             Application.DoEvents()
             f4.Btn_print_screen.PerformClick()
             ' a blank page is about 1 kB, one with the capture on it tens of kB
