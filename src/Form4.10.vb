@@ -156,6 +156,7 @@ Partial Public Class Form4
         graphic.DrawLine(mypen, x1, y1, x2, y2)
 
         graphic.Dispose()
+        mypen.Dispose()
 
     End Sub
 
@@ -167,6 +168,7 @@ Partial Public Class Form4
         graphic.DrawLine(mypen, x1, y1, x2, y2)
 
         graphic.Dispose()
+        mypen.Dispose()
 
     End Sub
     Public Sub teken_kleppen3(ByVal x1 As Object, ByVal y1 As Object, ByVal x2 As Object, ByVal y2 As Object)
@@ -177,6 +179,7 @@ Partial Public Class Form4
         graphic.DrawLine(mypen, x1, y1, x2, y2)
 
         graphic.Dispose()
+        mypen.Dispose()
 
     End Sub
     Public Sub wis_lijn1(ByVal x1 As Object, ByVal y1 As Object, ByVal x2 As Object, ByVal y2 As Object)
@@ -204,10 +207,12 @@ Partial Public Class Form4
 
         graphic = kleppen_1.CreateGraphics
         graphic.FillRectangle(Brushes.White, 0, 0, kleppen_1.Width, kleppen_1.Height)
+        graphic.Dispose()
 
         ' Each panel gets its own Graphics object.
         graphic = kleppen_2.CreateGraphics
         graphic.FillRectangle(Brushes.White, 0, 0, kleppen_2.Width, kleppen_2.Height)
+        graphic.Dispose()
 
         graphic = kleppen_3.CreateGraphics
         graphic.FillRectangle(Brushes.White, 0, 0, kleppen_3.Width, kleppen_3.Height)

@@ -203,6 +203,7 @@ Partial Public Class Form4
         Dim g As Graphics = munits.CreateGraphics()
         g.DrawLine(l1, x1, y1, x2, y2)
         g.Dispose()
+        l1.Dispose()
     End Sub
     Sub teken_lijn_rood(ByVal x1, ByVal y1, ByVal x2, ByVal y2)
         Dim l1 As New Pen(Color.Red, 3)
@@ -227,6 +228,7 @@ Partial Public Class Form4
         Dim g2 As Graphics = teken_frame.CreateGraphics()
         g2.DrawLine(l2, x1, y1, x2, y2)
         g2.Dispose()
+        l2.Dispose()
     End Sub
     Sub teken_pijl_rood(ByVal teken_frame, ByVal x1, ByVal y1, ByVal x2, ByVal y2)
         Dim l2 As New Pen(Color.Red, 3)
@@ -234,6 +236,7 @@ Partial Public Class Form4
         Dim g2 As Graphics = teken_frame.CreateGraphics()
         g2.DrawLine(l2, x1, y1, x2, y2)
         g2.Dispose()
+        l2.Dispose()
     End Sub
     ''' <summary>
     ''' x2 and y2 are the rectangle's width and height, not its opposite corner.
@@ -249,6 +252,7 @@ Partial Public Class Form4
         Dim g As Graphics = teken_frame.CreateGraphics()
         g.DrawRectangle(l1, x1, y1, x2, y2)
         g.Dispose()
+        l1.Dispose()
     End Sub
     ''' <summary>
     ''' The ellipse fills the box at (x1, y1) with width x2 and height y2. Only equal values give a

@@ -172,6 +172,7 @@ Partial Public Class Form4
 
         Dim myGraphics As Graphics = Me.CreateGraphics()
         Dim s As Size = Me.Size
+        If memoryImage IsNot Nothing Then memoryImage.Dispose()
         memoryImage = New Bitmap(s.Width, s.Height, myGraphics)
         Dim memoryGraphics As Graphics = Graphics.FromImage(memoryImage)
         Dim dc1 As IntPtr = myGraphics.GetHdc
@@ -180,6 +181,8 @@ Partial Public Class Form4
         ' Both device contexts must be released before either Graphics object is used again.
         myGraphics.ReleaseHdc(dc1)
         memoryGraphics.ReleaseHdc(dc2)
+        myGraphics.Dispose()
+        memoryGraphics.Dispose()
 
     End Sub
 

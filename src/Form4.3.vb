@@ -305,6 +305,7 @@ Partial Public Class Form4
         Select Case (Cbo_unit3.SelectedIndex)
             Case 0 'unit 3 is set to cool:
                 obj_munit3b.status = "koelen"
+                munit3_pic.Width = 32
                 munit3_pic.Left = (0.5 * munit3.Width - 0.5 * munit3_pic.Width)
                 munit3_pic.Image = mkoelen.Image
                 hsb_unit3_w.Enabled = True
@@ -320,13 +321,13 @@ Partial Public Class Form4
                 Lbl_mUNIT_3_WAARDE.Text = obj_munit3b.waarde & " 'C"
                 Lbl_mUNIT_3_WAARDE.Left = munit3_pic.Left
                 Lbl_mUNIT_3_W_cop.Visible = False 'disable unit 3 cop(kw) set disable
-                munit3_pic.Width = 32
                 hsb_unit3_w.Dock = DockStyle.Bottom
                 hsb_unit3_w_cop.Visible = False
                 Lbl_mUNIT_3_WAARDE.Left = munit3_pic.Left
                 fra_unit3_kw.Visible = False
             Case 1 'unit 3 is set to warm:
                 obj_munit3b.status = "verwarmen"
+                munit3_pic.Width = 32
                 munit3_pic.Left = (0.5 * munit3.Width - 0.5 * munit3_pic.Width)
                 munit3_pic.Image = mverwarmen.Image
                 hsb_unit3_w.Enabled = True
@@ -341,13 +342,13 @@ Partial Public Class Form4
                 Lbl_mUNIT_3_WAARDE.Text = obj_munit3b.waarde & " 'C"
                 Lbl_mUNIT_3_WAARDE.Left = munit3_pic.Left
                 Lbl_mUNIT_3_W_cop.Visible = False 'disable unit 3 cop(kw) set disable
-                munit3_pic.Width = 32
                 hsb_unit3_w.Dock = DockStyle.Bottom
                 hsb_unit3_w_cop.Visible = False
                 Lbl_mUNIT_3_WAARDE.Left = munit3_pic.Left
                 fra_unit3_kw.Visible = False
             Case 2, 3 'unit 3 is set to hum
                 obj_munit3b.status = "bevochtigen"
+                munit3_pic.Width = 32
                 munit3_pic.Left = (0.5 * munit3.Width - 0.5 * munit3_pic.Width)
                 munit3_pic.Image = mbevochtigen.Image
                 hsb_unit3_w.Enabled = True
@@ -362,13 +363,13 @@ Partial Public Class Form4
                 Lbl_mUNIT_3_WAARDE.Text = obj_munit3b.waarde & " g/kg"
                 Lbl_mUNIT_3_WAARDE.Left = munit3_pic.Left
                 Lbl_mUNIT_3_W_cop.Visible = False 'disable unit 3 cop(kw) set disable
-                munit3_pic.Width = 32
                 hsb_unit3_w.Dock = DockStyle.Bottom
                 hsb_unit3_w_cop.Visible = False
                 Lbl_mUNIT_3_WAARDE.Left = munit3_pic.Left
                 fra_unit3_kw.Visible = False
             Case 4
                 obj_munit3b.status = "ventilator"
+                munit3_pic.Width = 32
                 munit3_pic.Left = (0.5 * munit3.Width - 0.5 * munit3_pic.Width)
                 munit3_pic.Image = mventilator.Image
                 hsb_unit3_w.Enabled = True
@@ -383,7 +384,6 @@ Partial Public Class Form4
                 Lbl_mUNIT_3_WAARDE.Text = obj_munit3b.waarde & " mB"
                 Lbl_mUNIT_3_WAARDE.Left = munit3_pic.Left
                 Lbl_mUNIT_3_W_cop.Visible = False 'disable unit 3 cop(kw) set disable
-                munit3_pic.Width = 32
                 hsb_unit3_w.Dock = DockStyle.Bottom
                 hsb_unit3_w_cop.Visible = False
                 Lbl_mUNIT_3_WAARDE.Left = munit3_pic.Left
@@ -419,13 +419,14 @@ Partial Public Class Form4
             Case 6
                 'leeg
                 obj_munit3b.status = "leeg"
+                munit3_pic.Width = 32
                 munit3_pic.Left = (0.5 * munit3.Width - 0.5 * munit3_pic.Width)
                 munit3_pic.Image = mleeg.Image
                 obj_munit3b.waarde = 0
                 Lbl_mUNIT_3_WAARDE.Text = ""
                 Lbl_mUNIT_3_WAARDE.Left = munit3_pic.Left
                 Lbl_mUNIT_3_W_cop.Visible = False 'disable unit 3 cop(kw) set disable
-                munit3_pic.Width = 32
+                hsb_unit3_w_cop.Visible = False
                 Lbl_mUNIT_3_WAARDE.Left = munit3_pic.Left
                 fra_unit3_kw.Visible = False
                 With hsb_unit3_w

@@ -130,6 +130,7 @@ Partial Public Class Form4
                 Lbl_mUNIT_4_WAARDE.Left = munit4_pic.Left
                 Lbl_mUNIT_4_W_cop.Visible = False
                 munit4_pic.Width = 32
+                hsb_unit4_w_cop.Visible = False
                 Lbl_mUNIT_4_WAARDE.Left = munit3_pic.Left
                 fra_unit4_kw.Visible = False
                 ' The range is reset before Value = 0 so that 0 is valid whatever mode came
@@ -270,6 +271,9 @@ Partial Public Class Form4
                 munit5_pic.Image = mleeg.Image
                 obj_munit5b.waarde = 0
                 Lbl_mUNIT_5_WAARDE.Text = ""
+                munit5_pic.Width = 32
+                hsb_unit5_w_cop.Visible = False
+                Lbl_mUNIT_5_WAARDE.Left = munit5_pic.Left
                 fra_unit5_kw.Visible = False
                 With hsb_unit5_w
                     .Minimum = 0

@@ -95,10 +95,10 @@ Partial Public Class Form4
         fra_room.Top = fra_qm_toev.Top
         fra_room.Left = fra_qm_toev.Left + fra_qm_toev.Width + 10
 
-        fra_unit7a.Top = fra_wtw_a.Top
-        fra_unit7a.Left = fra_unit7b.Left + fra_unit7b.Width + 4
         fra_unit7b.Top = fra_wtw_a.Top
         fra_unit7b.Left = GroupBox5.Left + GroupBox5.Width + 4
+        fra_unit7a.Top = fra_wtw_a.Top
+        fra_unit7a.Left = fra_unit7b.Left + fra_unit7b.Width + 4
 
         fra_unit6b.Left = fra_unit2a.Left
         fra_unit6b.Top = fra_unit7b.Top
@@ -180,14 +180,14 @@ Partial Public Class Form4
         ' and fra_unit7b, with 16 px gaps instead of 4.
         fra_unit1a.Left = GroupBox3.Left + GroupBox3.Width + 16
         fra_unit1a.Top = 0.5 * mbuitenunit.Height - 0.5 * fra_unit1a.Height
-        fra_unit2b.Left = munit3.Left - fra_unit2b.Width - 16
-        fra_unit2b.Top = fra_wtw_a.Top
 
         ' In this model the unit row follows fra_wtw_a's row and munit6a follows fra_wtw_T's, the
         ' reverse of teken_model_wtw. Both frames are hidden at the end but still serve as
         ' anchors.
         munit3.Left = fra_wtw_a.Left + fra_wtw_a.Width + 2 * fra_unit2b.Width + 5
         munit3.Top = fra_wtw_a.Top
+        fra_unit2b.Left = munit3.Left - fra_unit2b.Width - 16
+        fra_unit2b.Top = fra_wtw_a.Top
         fra_unit3.Left = munit3.Left + munit3.Width + 4
         fra_unit3.Top = fra_wtw_a.Top
 
@@ -406,6 +406,8 @@ Partial Public Class Form4
         fra_unit5_kw.Top = munit5.Top - fra_unit5_kw.Height
         fra_unit5_kw.Left = munit5.Left
 
+        fra_unit8.Top = fra_wtw_a.Top
+        fra_unit8.Left = 4
         kleppen_2.Top = fra_wtw_a.Top + 0.5 * fra_wtw_a.Height - 0.5 * kleppen_2.Height
         kleppen_2.Left = fra_unit8.Left + fra_unit8.Width + 15
         kleppen_3.Left = GroupBox3.Left - 30
@@ -415,8 +417,6 @@ Partial Public Class Form4
         lbl_klep_servo.Left = hsb_kleppen.Left
         lbl_klep_servo.Top = hsb_kleppen.Top - lbl_klep_servo.Height
 
-        fra_unit8.Top = fra_wtw_a.Top
-        fra_unit8.Left = 4
         GroupBox5.Top = fra_wtw_a.Top + 0.5 * fra_wtw_a.Height - 0.5 * GroupBox5.Height
         GroupBox5.Left = kleppen_2.Left + kleppen_2.Width + 5
         fra_unit7b.Top = fra_wtw_a.Top

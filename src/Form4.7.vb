@@ -263,12 +263,12 @@ Partial Public Class Form4
         fra_unit1a.Top = 110
         fra_unit1a.Left = 0.3 * munits.Width
 
+        fra_unit2a.Left = 0.15 * munits.Width
         fra_unit2b.Top = 110
         fra_unit2b.Left = fra_unit2a.Left
         ' Stacks fra_unit2a under fra_unit2b, leaving room for the marker and label of fra_unit2b
         ' plus 10 px. With heights 60, 20 and 15 and Top 110, it lands at 215.
         fra_unit2a.Top = fra_unit2b.Top + fra_unit2b.Height + pbx_munit2b_c.Height + Lbl_UNIT2b_Con.Height + 10
-        fra_unit2a.Left = 0.15 * munits.Width
         fra_unit3.Top = fra_unit2a.Top
         fra_unit3.Left = 0.4 * munits.Width
 

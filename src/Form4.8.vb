@@ -449,6 +449,13 @@ Partial Public Class Form4
 
         End With
 
+        With obj_munit1b
+          .abs_vocht = obj_munit1a.abs_vocht
+          .rel_vocht = 0
+          .luchtdruk = obj_buiten.luchtdruk
+          .berekening(.luchtdruk, .temp, .rel_vocht, .abs_vocht, .ntb, .enthalpie)
+        End With
+
         'bereken dauwpunt afvoerlucht
         With obj_munit6b
           ' 6b takes 6a's moisture at the temperature just copied from 6a, so it matches 6a unless

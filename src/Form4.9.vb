@@ -39,7 +39,7 @@ Partial Public Class Form4
         '*********************************************************************************************
         'Berekening van condensatie.
         unit_1_cond = 0 : unit_2a_cond = 0 : unit_2b_cond = 0 : unit_3_cond = 0 : unit_4_cond = 0 : unit_5_cond = 0 : _
-        unit_6_cond = 0 : unit_7a_cond = 0 : unit_7b_cond = 0 : unit_8_cond = 0 : units_cond = 0
+        unit_6_cond = 0 : unit_7a_cond = 0 : unit_7b_cond = 0 : unit_8_cond = 0 : units_cond = 0 : v_cond = 0
 
         'flag_cond is gewoon een Flag of T in MHB in MS-DOS.
         If flag_cond = True Then : flag_cond = False : Else : flag_cond = True : End If
@@ -187,9 +187,8 @@ Partial Public Class Form4
                     ' and a 2.0 g/kg drop give 1.4 g/kg recovered and 0.6 g/kg in v_cond.
                     v_terug = Hsb_tw_v_rendement.Value * unit_7a_cond * 0.01
                     lbl_v_terug.Text = CStr(Math.Round(v_terug, 2)) & " g/kg"
-                    ' v_cond is not reset with the other values at the start. When this branch
-                    ' does not run, the totals for indexes 2 and 3 reuse the last value computed
-                    ' here.
+                    ' v_cond is reset with the other values at the start, so when this branch
+                    ' does not run the totals for indexes 2 and 3 count no 7b condensate.
                     v_cond = (100 - Hsb_tw_v_rendement.Value) * unit_7a_cond * 0.01
                     Lbl_UNIT7b_Con.Text = CStr(Math.Round(v_cond, 2)) & " g/kg"
                 Case 5
@@ -229,6 +228,7 @@ Partial Public Class Form4
             If unit_4_cond < 0 Then unit_4_cond = 0
             If unit_5_cond < 0 Then unit_5_cond = 0
             If unit_7a_cond < 0 Then unit_7a_cond = 0
+            If unit_7b_cond < 0 Then unit_7b_cond = 0
             If unit_8_cond < 0 Then unit_8_cond = 0
         End If
 
@@ -264,7 +264,7 @@ Partial Public Class Form4
             pbx_munit2b_c.Visible = False
         End If
         'Objecten 3a en 3b
-        If obj_munit3a.rel_vocht >= 0.99 Or obj_munit3b.rel_vocht >= 0.99 And Cbo_wtw_k.SelectedIndex <> 8 Then
+        If (obj_munit3a.rel_vocht >= 0.99 Or obj_munit3b.rel_vocht >= 0.99) And Cbo_wtw_k.SelectedIndex <> 8 Then
             pbx_munit3_c.Visible = True
             If flag_cond = True Then
                 pbx_munit3_c.Image = mcondens_a.Image
@@ -469,6 +469,7 @@ Partial Public Class Form4
                     End If
                     If pbx_munit3_c.Visible = True Then
                         x1 = pbx_munit3_c.Left
+                        x2 = munits.Width - 8
                         y1 = pbx_munit3_c.Top + pbx_munit3_c.Height + 2
                         y2 = y1
                         teken_lijn_blauw(x1, y1, x2, y2)

@@ -162,6 +162,50 @@ Public Class Form4Tests
     End Sub
 
     <Fact>
+    Public Sub Opbouw_van_een_soort_na_een_andere()
+        Dim f = Open()
+        Try
+            f.Cbo_wtw_k.SelectedIndex = 1
+            f.Cbo_wtw_k.SelectedIndex = 0
+            Assert.Equal(f.fra_unit7b.Left + f.fra_unit7b.Width + 4, f.fra_unit7a.Left)
+            f.Cbo_wtw_k.SelectedIndex = 8
+            Assert.Equal(f.fra_unit2a.Left, f.fra_unit2b.Left)
+            f.Cbo_wtw_k.SelectedIndex = 6
+            f.Cbo_wtw_k.SelectedIndex = 1
+            Assert.Equal(f.munit3.Left - f.fra_unit2b.Width - 16, f.fra_unit2b.Left)
+            f.Cbo_wtw_k.SelectedIndex = 3
+            f.Cbo_wtw_k.SelectedIndex = 5
+            Assert.Equal(4 + f.fra_unit8.Width + 15, f.kleppen_2.Left)
+        Finally
+            f.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Condensaat_van_het_warmtewiel_alleen_zolang_7b_condenseert()
+        Dim f = Open()
+        Try
+            f.Cbo_wtw_k.SelectedIndex = 2
+            Schuif(f.hsb_kleppen, 0)
+            Schuif(f.hsb_unit6_rv, 90)
+            Reken(f) : Reken(f)
+            Assert.True(f.pbx_munit7b_c.Visible)
+            Assert.Equal(f.Lbl_UNIT7b_Con.Text, f.Lbl_UNITs_Con.Text)
+            ' dry return air under another type, then the wheel again: 7b no longer condenses and
+            ' nothing is left in the total
+            f.Cbo_wtw_k.SelectedIndex = 0
+            Schuif(f.hsb_unit6_rv, 30)
+            Reken(f) : Reken(f)
+            f.Cbo_wtw_k.SelectedIndex = 2
+            Reken(f)
+            Assert.False(f.pbx_munit7b_c.Visible)
+            Assert.Equal("", f.Lbl_UNITs_Con.Text)
+        Finally
+            f.Close()
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub Secties_koelen_verwarmen_bevochtigen_ventilator()
         Dim f = Open()
         Try
