@@ -161,9 +161,11 @@ Public Class MDIParent1
 
         ' The capture must be stored in PictureBox1 before Print runs, because PrintGraphic reads
         ' the image from there when the page is drawn.
+        If PictureBox1.Image IsNot Nothing Then PictureBox1.Image.Dispose()
         PictureBox1.Image = MaakSchermafdruk()
 
         Try
+            RemoveHandler PrintDocument1.PrintPage, AddressOf PrintGraphic
             AddHandler PrintDocument1.PrintPage, AddressOf PrintGraphic
             PrintDocument1.Print()
 
@@ -176,8 +178,8 @@ Public Class MDIParent1
 
     End Sub
     ''' <summary>
-    ''' Captures a screen area starting at screen point (0,0) with the size of the whole virtual
-    ''' screen, so every window visible at that moment ends up in the bitmap, not just this form.
+    ''' Captures the whole virtual screen from its top-left corner, so every window visible at that
+    ''' moment ends up in the bitmap, not just this form.
     ''' The caller owns the returned bitmap.
     ''' </summary>
     Function MaakSchermafdruk() As Bitmap
@@ -188,7 +190,7 @@ Public Class MDIParent1
         bmp = New Bitmap(screenRect.Width, System.Windows.Forms.SystemInformation.VirtualScreen.Height)
 
         Using g As Graphics = Graphics.FromImage(bmp)
-            g.CopyFromScreen(0, 0, 0, 0, bmp.Size)
+            g.CopyFromScreen(screenRect.X, screenRect.Y, 0, 0, bmp.Size)
         End Using
 
         Return bmp
@@ -215,11 +217,13 @@ Public Class MDIParent1
             PictureBox1.Height = .Screen.WorkingArea.Height * 0.8
         End With
 
+        If PictureBox1.Image IsNot Nothing Then PictureBox1.Image.Dispose()
         PictureBox1.Image = MaakSchermafdruk()
         Me.Text = "Print Preview"
         ' The message box blocks here, so the enlarged capture stays on screen until it is
         ' dismissed. After that the box shrinks back to 10x10.
         MsgBox("Print Preview" & vbCrLf)
+        Me.Text = str_versie
 
         PictureBox1.Left = 0
         PictureBox1.Top = 0
@@ -259,9 +263,11 @@ Public Class MDIParent1
             PictureBox1.Height = .Screen.WorkingArea.Height * 0.8
         End With
 
+        If PictureBox1.Image IsNot Nothing Then PictureBox1.Image.Dispose()
         PictureBox1.Image = MaakSchermafdruk()
         Me.Text = "Print Preview"
         MsgBox("Print Preview" & vbCrLf)
+        Me.Text = str_versie
 
         PictureBox1.Left = 0
         PictureBox1.Top = 0
@@ -278,9 +284,11 @@ Public Class MDIParent1
             dr = Math.Sqrt(i)
         Next
 
+        If PictureBox1.Image IsNot Nothing Then PictureBox1.Image.Dispose()
         PictureBox1.Image = MaakSchermafdruk()
 
         Try
+            RemoveHandler PrintDocument1.PrintPage, AddressOf PrintGraphic
             AddHandler PrintDocument1.PrintPage, AddressOf PrintGraphic
             PrintDocument1.Print()
         Catch ex As Exception

@@ -116,7 +116,7 @@ Partial Public Class grafiek
 
             sca0.Symbol.Fill = New Fill(Color.Black)
             sca2.Symbol.Fill = New Fill(Color.BlueViolet)
-            sca3.Symbol.Fill = New Fill(Color.Black)
+            sca3.Symbol.Fill = New Fill(Color.Brown)
             sca4.Symbol.Fill = New Fill(Color.CadetBlue)
             sca5.Symbol.Fill = New Fill(Color.Chocolate)
             sca6.Symbol.Fill = New Fill(Color.Coral)
@@ -126,13 +126,13 @@ Partial Public Class grafiek
             sca10.Symbol.Fill = New Fill(Color.DarkGray)
             sca11.Symbol.Fill = New Fill(Color.DarkMagenta)
             sca12.Symbol.Fill = New Fill(Color.DarkOrange)
-            sca13.Symbol.Fill = New Fill(Color.DarkRed)
-            sca14.Symbol.Fill = New Fill(Color.DarkViolet)
+            sca13.Symbol.Fill = New Fill(Color.DarkViolet)
+            sca14.Symbol.Fill = New Fill(Color.DarkRed)
             sca15.Symbol.Fill = New Fill(Color.ForestGreen)
-            sca16.Symbol.Fill = New Fill(Color.GreenYellow)
-            sca17.Symbol.Fill = New Fill(Color.IndianRed)
-            sca18.Symbol.Fill = New Fill(Color.LawnGreen)
-            sca19.Symbol.Fill = New Fill(Color.Magenta)
+            sca16.Symbol.Fill = New Fill(Color.Magenta)
+            sca17.Symbol.Fill = New Fill(Color.LawnGreen)
+            sca18.Symbol.Fill = New Fill(Color.IndianRed)
+            sca19.Symbol.Fill = New Fill(Color.GreenYellow)
             sca1.Symbol.Fill = New Fill(Color.Blue)
             ' The curves are drawn with circle symbols, so the chosen line thickness is applied as
             ' symbol size.

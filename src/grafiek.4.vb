@@ -110,7 +110,7 @@ Partial Public Class grafiek
                 ' plotted temperature. From -25 to 20 this gives about 901 steps times 20
                 ' humidities, roughly 18,000 berekening calls.
                 For m = -25 To 20 Step 0.05
-                    temp = m
+                    temp = Math.Round(m, 1)
                     ' From case 2 on, all twenty lines from 5 % to 100 % in steps of 5 % are
                     ' filled. The 5 % to 25 % lines are always added, and only 30 % and up are
                     ' checked against 200.
@@ -235,7 +235,7 @@ Partial Public Class grafiek
                 ' From 0 to 41 in steps of 0.05 gives about 821 temperatures, and the Y axis
                 ' covers exactly this range.
                 For m = 0 To 41 Step 0.05
-                    temp = m
+                    temp = Math.Round(m, 1)
                     rv = 0.05
                     berekening(ld, temp, rv, av)
                     temp = Math.Round(temp, 1)
@@ -358,7 +358,7 @@ Partial Public Class grafiek
                 ' From 20 to 60 in steps of 0.05 gives about 801 temperatures, and the Y axis
                 ' covers exactly this range.
                 For m = 20 To 60 Step 0.05
-                    temp = m
+                    temp = Math.Round(m, 1)
                     rv = 0.05
                     berekening(ld, temp, rv, av)
                     temp = Math.Round(temp, 1)
@@ -478,7 +478,7 @@ Partial Public Class grafiek
                 Zg1.GraphPane.YAxis.Scale.Min = 30 : Zg1.GraphPane.YAxis.Scale.Max = 80
                 av = 0 : nbt = 0
                 For m = 40 To 80 Step 0.05
-                    temp = m
+                    temp = Math.Round(m, 1)
                     rv = 0.05
                     berekening(ld, temp, rv, av)
                     temp = Math.Round(temp, 1)
@@ -599,7 +599,7 @@ Partial Public Class grafiek
                 ' roughly 80,000 berekening calls, the heaviest case. About ten consecutive steps
                 ' round to each plotted tenth of a degree.
                 For m = 60 To 100 Step 0.01
-                    temp = m
+                    temp = Math.Round(m, 1)
                     rv = 0.05
                     berekening(ld, temp, rv, av)
                     temp = Math.Round(temp, 1)

@@ -481,6 +481,8 @@ Public Class werkblad
                         End While
                     Catch Ex As Exception
                         Throw Ex
+                    Finally
+                        datafile.Close()
                     End Try
                 End If
             End With
@@ -488,16 +490,19 @@ Public Class werkblad
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, Me.Text)
         End Try
 
-        flag_verwijder_row = True
-        nieuw_punt_teller = teller
-        flag_maak_nieuw_punt = False
-        ' Only the last two assignments take effect. Both counters become the number of data rows,
-        ' so Timer1_Tick does not recalculate loaded rows. A cancelled dialog leaves teller 0, and
-        ' both become -1.
-        punt_teller = teller + 1
-        oud_punt_teller = punt_teller
-        oud_punt_teller = teller - 1
-        punt_teller = teller - 1
+        ' A cancelled dialog reads no line (teller 0) and leaves the counters as the Clear before it
+        ' left them.
+        If teller > 0 Then
+            flag_verwijder_row = True
+            nieuw_punt_teller = teller
+            flag_maak_nieuw_punt = False
+            ' Only the last two assignments take effect. Both counters become the number of data
+            ' rows, so Timer1_Tick does not recalculate loaded rows.
+            punt_teller = teller + 1
+            oud_punt_teller = punt_teller
+            oud_punt_teller = teller - 1
+            punt_teller = teller - 1
+        End If
 
         DataGridView1.Refresh()
         ' Must run after loading, because the file's header line has overwritten row 0.

@@ -140,6 +140,15 @@ Public Class Antwoorden
                End Function
     End Function
 
+    Public Shared Function Annuleren(ByVal dialoog As FileDialog) As Func(Of Boolean)
+        Return Function()
+                   Dim form As Form = GetType(CommonDialog).GetField("form", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(dialoog)
+                   If form Is Nothing OrElse Not form.Visible Then Return False
+                   CType(GetType(FileDialog).GetField("cancelButton", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(dialoog), Button).PerformClick()
+                   Return True
+               End Function
+    End Function
+
     Public Sub Dispose() Implements IDisposable.Dispose
         klok.Dispose()
     End Sub

@@ -179,6 +179,15 @@ Public Class WerkbladTests
             Tik(g.Timer_zg1)
             Tik(g.timer_load)
             Assert.Equal("1,2,ArrowObj,3", String.Join(",", Objecten().Split(","c).Distinct()))
+
+            ' a cancelled open leaves the worksheet as Clear does: the next point is point 1
+            Using a As New Antwoorden(Antwoorden.Annuleren(w.OpenFileDialog1))
+                hoofd.OpenToolStripButton.PerformClick()
+            End Using
+            Punt("50", 200)
+            Assert.Equal(1, punt_teller)
+            Assert.Equal(40.4, tabellen(1).Abs_vocht)
+            Assert.Equal(" 'C", tabellen(0).Droge_bol)
         Finally
             hoofd.Close()
             IO.File.Delete(pad)
