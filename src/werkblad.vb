@@ -328,7 +328,9 @@ Public Class werkblad
         Dim String_1, String_2, String_3, String_4, String_5, String_6, String_7, String_8, String_9 As String
         Dim String_10, String_12, String_13, String_14, String_15, String_16, String_17 As String
         Dim String_18, String_19, String_20, String_21, String_22, String_23, String_24 As String
-        ' Rows are built before the dialog opens. Row 0 is then replaced by the header line.
+        ' Rows are built before the dialog opens, inside the Try: a row deleted and not placed
+        ' again has no values, and the message then ends the save. Row 0 is replaced by the header.
+        Try
         For oregelnr As Integer = 1 To punt_teller 'Row loop
 
             String_1 = tabellen(oregelnr).N.ToString & ";"
@@ -358,8 +360,6 @@ Public Class werkblad
             str_rijen(oregelnr) = String_1 + String_10 + String_12 + String_13 + String_14 + String_15 + String_16 + String_17 + String_18 + String_2 + _
                                  String_3 + String_4 + String_5 + String_6 + String_7 + String_8 + String_9 + String_19 + String_20 + String_21 + String_22 + String_23 + String_24
         Next
-
-        Try
 
             With Me.SaveFileDialog1
                 .AddExtension = True

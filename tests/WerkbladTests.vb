@@ -139,6 +139,11 @@ Public Class WerkbladTests
             End Using
             Assert.Null(tabellen(2).N)
             Assert.True(flag_maak_nieuw_punt)
+            ' saved before it is placed again: a message, and the program goes on
+            Using a As New Antwoorden(Antwoorden.Melding(DialogResult.OK))
+                hoofd.SaveToolStripButton.PerformClick()
+                Assert.Equal(0, a.Over)
+            End Using
             Tik(g.Timer_zg1)
             Punt("20", 300)
             Assert.Equal(2, punt_teller)
