@@ -130,8 +130,7 @@ Public Class Antwoorden
 
     Public Shared Function Bestand(ByVal dialoog As FileDialog, ByVal pad As String) As Func(Of Boolean)
         Return Function()
-                   Dim form As Form = GetType(CommonDialog).GetField("form", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(dialoog)
-                   If form Is Nothing OrElse Not form.Visible Then Return False
+                   If Not Zichtbaar(dialoog) Then Return False
                    Dim naam As ComboBox = GetType(FileDialog).GetField("fileNameComboBox", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(dialoog)
                    Dim knop As Button = GetType(FileDialog).GetField("openSaveButton", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(dialoog)
                    naam.Text = pad
@@ -140,10 +139,14 @@ Public Class Antwoorden
                End Function
     End Function
 
+    Private Shared Function Zichtbaar(ByVal dialoog As FileDialog) As Boolean
+        Dim form As Form = GetType(CommonDialog).GetField("form", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(dialoog)
+        Return form IsNot Nothing AndAlso form.Visible
+    End Function
+
     Public Shared Function Annuleren(ByVal dialoog As FileDialog) As Func(Of Boolean)
         Return Function()
-                   Dim form As Form = GetType(CommonDialog).GetField("form", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(dialoog)
-                   If form Is Nothing OrElse Not form.Visible Then Return False
+                   If Not Zichtbaar(dialoog) Then Return False
                    CType(GetType(FileDialog).GetField("cancelButton", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(dialoog), Button).PerformClick()
                    Return True
                End Function
