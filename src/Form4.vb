@@ -7,10 +7,6 @@ Imports ZedGraph
 Imports Microsoft.VisualBasic
 Imports Microsoft.Win32
 
-
-Imports mollier_v343.Units
-Imports mollier_v343.Conversions
-Imports mollier_v343.InputBox
 Imports System.Drawing.Printing
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Public Class Form4
