@@ -8,7 +8,7 @@ Partial Class grafiek
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
         Me.Zg1 = New ZedGraph.ZedGraphControl()
-        Me.hsb_druk_1 = New System.Windows.Forms.TabControl()
+        Me.Tbc_settings = New System.Windows.Forms.TabControl()
         Me.Tbp_lines_10_20 = New System.Windows.Forms.TabPage()
         Me.line_10 = New System.Windows.Forms.RadioButton()
         Me.line_20 = New System.Windows.Forms.RadioButton()
@@ -38,7 +38,7 @@ Partial Class grafiek
         Me.Timer_zg1 = New System.Windows.Forms.Timer(Me.components)
         Me.timer_load = New System.Windows.Forms.Timer(Me.components)
         Me.Website_link = New System.Windows.Forms.LinkLabel()
-        Me.hsb_druk_1.SuspendLayout()
+        Me.Tbc_settings.SuspendLayout()
         Me.Tbp_lines_10_20.SuspendLayout()
         Me.tbp_thicness.SuspendLayout()
         Me.Tbp_lines.SuspendLayout()
@@ -61,22 +61,22 @@ Partial Class grafiek
         Me.Zg1.ScrollMinY2 = 0.0R
         Me.Zg1.Size = New System.Drawing.Size(829, 211)
         Me.Zg1.TabIndex = 0
-        'hsb_druk_1
-        Me.hsb_druk_1.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.hsb_druk_1.Controls.Add(Me.Tbp_lines_10_20)
-        Me.hsb_druk_1.Controls.Add(Me.tbp_thicness)
-        Me.hsb_druk_1.Controls.Add(Me.Tbp_lines)
-        Me.hsb_druk_1.Controls.Add(Me.Tbp_air_pressure)
-        Me.hsb_druk_1.Controls.Add(Me.Tbp_Temp_Range)
-        Me.hsb_druk_1.Controls.Add(Me.Tbp_raster)
-        Me.hsb_druk_1.Controls.Add(Me.Tbp_clear)
-        Me.hsb_druk_1.HotTrack = True
-        Me.hsb_druk_1.Location = New System.Drawing.Point(436, 163)
-        Me.hsb_druk_1.Margin = New System.Windows.Forms.Padding(2)
-        Me.hsb_druk_1.Name = "hsb_druk_1"
-        Me.hsb_druk_1.SelectedIndex = 0
-        Me.hsb_druk_1.Size = New System.Drawing.Size(393, 48)
-        Me.hsb_druk_1.TabIndex = 58
+        'Tbc_settings
+        Me.Tbc_settings.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.Tbc_settings.Controls.Add(Me.Tbp_lines_10_20)
+        Me.Tbc_settings.Controls.Add(Me.tbp_thicness)
+        Me.Tbc_settings.Controls.Add(Me.Tbp_lines)
+        Me.Tbc_settings.Controls.Add(Me.Tbp_air_pressure)
+        Me.Tbc_settings.Controls.Add(Me.Tbp_Temp_Range)
+        Me.Tbc_settings.Controls.Add(Me.Tbp_raster)
+        Me.Tbc_settings.Controls.Add(Me.Tbp_clear)
+        Me.Tbc_settings.HotTrack = True
+        Me.Tbc_settings.Location = New System.Drawing.Point(436, 163)
+        Me.Tbc_settings.Margin = New System.Windows.Forms.Padding(2)
+        Me.Tbc_settings.Name = "Tbc_settings"
+        Me.Tbc_settings.SelectedIndex = 0
+        Me.Tbc_settings.Size = New System.Drawing.Size(393, 48)
+        Me.Tbc_settings.TabIndex = 58
         'Tbp_lines_10_20
         Me.Tbp_lines_10_20.Controls.Add(Me.line_10)
         Me.Tbp_lines_10_20.Controls.Add(Me.line_20)
@@ -355,12 +355,12 @@ Partial Class grafiek
         Me.ClientSize = New System.Drawing.Size(829, 211)
         Me.Controls.Add(Me.Website_link)
         Me.Controls.Add(Me.Lbl_status)
-        Me.Controls.Add(Me.hsb_druk_1)
+        Me.Controls.Add(Me.Tbc_settings)
         Me.Controls.Add(Me.Zg1)
         Me.Margin = New System.Windows.Forms.Padding(2)
         Me.Name = "grafiek"
         Me.Text = "grafiek"
-        Me.hsb_druk_1.ResumeLayout(False)
+        Me.Tbc_settings.ResumeLayout(False)
         Me.Tbp_lines_10_20.ResumeLayout(False)
         Me.Tbp_lines_10_20.PerformLayout()
         Me.tbp_thicness.ResumeLayout(False)
@@ -378,7 +378,7 @@ Partial Class grafiek
 
     End Sub
     Friend WithEvents Zg1 As ZedGraph.ZedGraphControl
-    Friend WithEvents hsb_druk_1 As System.Windows.Forms.TabControl
+    Friend WithEvents Tbc_settings As System.Windows.Forms.TabControl
     Friend WithEvents Tbp_lines_10_20 As System.Windows.Forms.TabPage
     Friend WithEvents line_10 As System.Windows.Forms.RadioButton
 End Class

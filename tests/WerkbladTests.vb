@@ -23,7 +23,7 @@ Public Class WerkbladTests
     End Sub
 
     Private Sub Wis()
-        g.hsb_druk_1.SelectedTab = g.Tbp_clear
+        g.Tbc_settings.SelectedTab = g.Tbp_clear
         g.btn_verwijder_lijnen.PerformClick()
     End Sub
 
