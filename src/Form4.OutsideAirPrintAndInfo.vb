@@ -11,7 +11,7 @@ Partial Public Class Form4
     ''' Slider steps are 0.1 kg/s and hsb_kleppen is the recirculated share in percent, so flow 50
     ''' and kleppen 30 give 5 kg/s supply, 1.5 kg/s recirculated and 3.5 kg/s outdoor air.
     ''' </summary>
-    Private Sub hsb_flow_Scroll_1(ByVal sender As Object, ByVal e As System.Windows.Forms.ScrollEventArgs) Handles hsb_flow.Scroll
+    Private Sub hsb_flow_Scroll(ByVal sender As Object, ByVal e As System.Windows.Forms.ScrollEventArgs) Handles hsb_flow.Scroll
         qm_toev = hsb_flow.Value / 10
         fra_qm_toev.Text = qm_toev & " kg /s"
         ' The recirculated and outdoor flows always add up to the supply flow, because their

@@ -4,7 +4,7 @@ Imports System.Math
 Partial Public Class grafiek
     Inherits System.Windows.Forms.Form
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub grafiek_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' The graph is built before SetSize, so the pane is complete when the control first gets
         ' its final size.
         CreateGraph(Zg1)

@@ -9,13 +9,13 @@ Partial Public Class grafiek
 
 #Region " Functions "
 
-    Private Sub line_10_CheckedChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles line_10.CheckedChanged
+    Private Sub line_10_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles line_10.CheckedChanged
 
-        ververs_linen_10()
+        ververs_lijnen_10()
     End Sub
 
 
-    Public Sub ververs_linen_10()
+    Public Sub ververs_lijnen_10()
 
         ' The first CheckedChanged only arms startflag_lijnen_10, and every later change rebuilds
         ' the chart. A first direct call to this public sub likewise does nothing.
@@ -79,7 +79,7 @@ Partial Public Class grafiek
 
     End Sub
 
-    Private Sub line_20_CheckedChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles line_20.CheckedChanged
+    Private Sub line_20_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles line_20.CheckedChanged
 
         ' As with line_10, the first event only sets the flag and later events rebuild the chart.
         If startflag_lijnen_20 = True Then ververs_lijnen_20()
@@ -138,7 +138,7 @@ Partial Public Class grafiek
 
     End Sub
 
-    Private Sub hsb_druk_Scroll_1(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ScrollEventArgs) Handles hsb_druk.Scroll
+    Private Sub hsb_druk_Scroll(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ScrollEventArgs) Handles hsb_druk.Scroll
 
         ' Bereken luchtdruk aan de hand van hoogte
         hoogte = hsb_druk.Value
@@ -554,7 +554,7 @@ Partial Public Class grafiek
 
     End Sub
 
-    Private Sub chk_Enthalpie_1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chk_Enthalpie.CheckedChanged
+    Private Sub chk_Enthalpie_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chk_Enthalpie.CheckedChanged
 
         ' Line families and point labels share one GraphObjList, so one family cannot be removed
         ' alone. The list is cleared, every family still checked is drawn again, and the points
@@ -599,7 +599,7 @@ Partial Public Class grafiek
 
     End Sub
 
-    Private Sub Chk_Soortelijke_massa_1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Chk_Soortelijke_massa.CheckedChanged
+    Private Sub Chk_Soortelijke_massa_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Chk_Soortelijke_massa.CheckedChanged
 
         If Chk_Soortelijke_massa.Checked = True Then
 
@@ -634,7 +634,7 @@ Partial Public Class grafiek
 
     End Sub
 
-    Private Sub chk_wet_bulb_1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chk_wet_bulb.CheckedChanged
+    Private Sub chk_wet_bulb_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chk_wet_bulb.CheckedChanged
 
         If chk_wet_bulb.Checked = True Then
 
@@ -672,7 +672,7 @@ Partial Public Class grafiek
 
     End Sub
 
-    Private Sub Chk_dampdruk_1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Chk_dampdruk.CheckedChanged
+    Private Sub Chk_dampdruk_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Chk_dampdruk.CheckedChanged
 
         If Chk_dampdruk.Checked = True Then
 

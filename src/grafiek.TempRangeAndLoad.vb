@@ -256,7 +256,7 @@ Partial Public Class grafiek
 
             Next
 
-            ververs_linen_10()
+            ververs_lijnen_10()
             ververs_lijnen_20()
 
 
