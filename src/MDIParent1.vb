@@ -187,7 +187,7 @@ Public Class MDIParent1
         Dim bmp As Bitmap
 
         screenRect = System.Windows.Forms.SystemInformation.VirtualScreen
-        bmp = New Bitmap(screenRect.Width, System.Windows.Forms.SystemInformation.VirtualScreen.Height)
+        bmp = New Bitmap(screenRect.Width, screenRect.Height)
 
         Using g As Graphics = Graphics.FromImage(bmp)
             g.CopyFromScreen(screenRect.X, screenRect.Y, 0, 0, bmp.Size)
