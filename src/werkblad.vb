@@ -221,16 +221,16 @@ Public Class werkblad
         E = (353.15 / (273.15 + temp))
 
         '' rv herrekenen zodat weg 0,0000001 etc foutjes ivm omzetting
-        rv = Math.Round((rv) * 1, 3)
+        rv = Math.Round(rv, 3)
         ' From here av is in g/kg. The voelbaar_water and latent_waterdamp lines divide by 1000
         ' again, and they use this rounded value.
         av = Math.Round((av) * 1000, 1)
-        ekj = Math.Round((ekj) * 1, 1)
+        ekj = Math.Round(ekj, 1)
         dp = Math.Round(dp, 1)
         ' pd is kept as tenths of kPa and divided by 10 when stored. Example: 1.1693 becomes 11.7,
         ' which is stored as 1.17.
         pd = Math.Round(pd * 10, 1)
-        ro = Math.Round((ro) * 1, 2)
+        ro = Math.Round(ro, 2)
         ' Taken from the already rounded ro, so sv carries ro's rounding.
         sv = Math.Round(1 / ro, 2)
         D = Math.Round(D, 2)
@@ -325,40 +325,35 @@ Public Class werkblad
     End Sub
     Sub save_file()
 
-        Dim String_1, String_2, String_3, String_4, String_5, String_6, String_7, String_8, String_9 As String
-        Dim String_10, String_12, String_13, String_14, String_15, String_16, String_17 As String
-        Dim String_18, String_19, String_20, String_21, String_22, String_23, String_24 As String
         ' Rows are built before the dialog opens, inside the Try: a row deleted and not placed
         ' again has no values, and the message then ends the save. Row 0 is replaced by the header.
         Try
         For oregelnr As Integer = 1 To punt_teller 'Row loop
 
-            String_1 = tabellen(oregelnr).N.ToString & ";"
-            String_10 = tabellen(oregelnr).Commentaar.ToString & ";"
-            String_12 = tabellen(oregelnr).Droge_bol.ToString & ";"
-            String_13 = tabellen(oregelnr).Natte_bol.ToString & ";"
-            String_14 = tabellen(oregelnr).rel_vocht.ToString & ";"
-            String_15 = tabellen(oregelnr).Abs_vocht.ToString & ";"
-            String_16 = tabellen(oregelnr).Delta_A.ToString & ";"
-            String_17 = tabellen(oregelnr).Enthalpie.ToString & ";"
-            String_18 = tabellen(oregelnr).Delta_E.ToString & ";"
-            String_2 = tabellen(oregelnr).Voelbaar_Lucht.ToString & ";"
-            String_3 = tabellen(oregelnr).Delta_L.ToString & ";"
-            String_4 = tabellen(oregelnr).Voelbaar_Water.ToString & ";"
-            String_5 = tabellen(oregelnr).Delta_W.ToString & ";"
-            String_6 = tabellen(oregelnr).Latent_Waterdamp.ToString & ";"
-            String_7 = tabellen(oregelnr).Delta_WD.ToString & ";"
-            String_8 = tabellen(oregelnr).Dauwpunt.ToString & ";"
-            String_9 = tabellen(oregelnr).Dampspanning.ToString & ";"
-            String_19 = tabellen(oregelnr).Soort_Mas.ToString & ";"
-            String_20 = tabellen(oregelnr).Soort_Vol.ToString & ";"
-            String_21 = tabellen(oregelnr).Hoogte.ToString & ";"
-            String_22 = tabellen(oregelnr).luchtdruk.ToString & ";"
-            String_23 = tabellen(oregelnr).X_pos.ToString & ";"
-            String_24 = tabellen(oregelnr).Y_pos.ToString
             ' The field order here must match the elementen indexes 0 to 22 in load_file.
-            str_rijen(oregelnr) = String_1 + String_10 + String_12 + String_13 + String_14 + String_15 + String_16 + String_17 + String_18 + String_2 + _
-                                 String_3 + String_4 + String_5 + String_6 + String_7 + String_8 + String_9 + String_19 + String_20 + String_21 + String_22 + String_23 + String_24
+            str_rijen(oregelnr) = tabellen(oregelnr).N.ToString & ";" & _
+                tabellen(oregelnr).Commentaar.ToString & ";" & _
+                tabellen(oregelnr).Droge_bol.ToString & ";" & _
+                tabellen(oregelnr).Natte_bol.ToString & ";" & _
+                tabellen(oregelnr).rel_vocht.ToString & ";" & _
+                tabellen(oregelnr).Abs_vocht.ToString & ";" & _
+                tabellen(oregelnr).Delta_A.ToString & ";" & _
+                tabellen(oregelnr).Enthalpie.ToString & ";" & _
+                tabellen(oregelnr).Delta_E.ToString & ";" & _
+                tabellen(oregelnr).Voelbaar_Lucht.ToString & ";" & _
+                tabellen(oregelnr).Delta_L.ToString & ";" & _
+                tabellen(oregelnr).Voelbaar_Water.ToString & ";" & _
+                tabellen(oregelnr).Delta_W.ToString & ";" & _
+                tabellen(oregelnr).Latent_Waterdamp.ToString & ";" & _
+                tabellen(oregelnr).Delta_WD.ToString & ";" & _
+                tabellen(oregelnr).Dauwpunt.ToString & ";" & _
+                tabellen(oregelnr).Dampspanning.ToString & ";" & _
+                tabellen(oregelnr).Soort_Mas.ToString & ";" & _
+                tabellen(oregelnr).Soort_Vol.ToString & ";" & _
+                tabellen(oregelnr).Hoogte.ToString & ";" & _
+                tabellen(oregelnr).luchtdruk.ToString & ";" & _
+                tabellen(oregelnr).X_pos.ToString & ";" & _
+                tabellen(oregelnr).Y_pos.ToString
         Next
 
             With Me.SaveFileDialog1
@@ -496,10 +491,8 @@ Public Class werkblad
             flag_verwijder_row = True
             nieuw_punt_teller = teller
             flag_maak_nieuw_punt = False
-            ' Only the last two assignments take effect. Both counters become the number of data
-            ' rows, so Timer1_Tick does not recalculate loaded rows.
-            punt_teller = teller + 1
-            oud_punt_teller = punt_teller
+            ' Both counters become the number of data rows, so Timer1_Tick does not recalculate
+            ' loaded rows.
             oud_punt_teller = teller - 1
             punt_teller = teller - 1
         End If
