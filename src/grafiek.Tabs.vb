@@ -3,10 +3,6 @@ Imports ZedGraph
 Partial Public Class grafiek
     Inherits System.Windows.Forms.Form
 
-#Region " Variables "
-
-#End Region
-
 #Region " Functions "
 
     Private Sub line_10_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles line_10.CheckedChanged
