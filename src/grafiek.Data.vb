@@ -1,8 +1,8 @@
 Imports System.Windows.Forms
 Imports System.Drawing.Printing
-Imports Zedgraph
-Imports Zedgraph.ZedGraphControl
-Imports Zedgraph.GraphPane
+Imports ZedGraph
+Imports ZedGraph.ZedGraphControl
+Imports ZedGraph.GraphPane
 Partial Public Class grafiek
     Inherits System.Windows.Forms.Form
 

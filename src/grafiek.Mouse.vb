@@ -8,7 +8,7 @@ Partial Public Class grafiek
     ''' No value is returned, so the handler yields False and ZedGraph still runs its own mouse
     ''' handling.
     ''' </summary>
-    Private Function zg1_MouseDownEvent(ByVal sender As ZedGraph.ZedGraphControl, ByVal e As System.Windows.Forms.MouseEventArgs) As Boolean Handles Zg1.MouseDownEvent
+    Private Function Zg1_MouseDownEvent(ByVal sender As ZedGraph.ZedGraphControl, ByVal e As System.Windows.Forms.MouseEventArgs) As Boolean Handles Zg1.MouseDownEvent
 
         Dim myPoint As PointPair = New PointPair(e.X, e.Y)
         Dim myPane As GraphPane = sender.MasterPane.FindPane(myPoint)
