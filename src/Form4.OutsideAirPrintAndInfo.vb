@@ -120,10 +120,6 @@ Partial Public Class Form4
         ' before tekst_bunit so the text shows the new values.
         obj_buiten.temp = hsb_mb_t.Value / 10
         obj_buiten.berekening(obj_buiten.luchtdruk, obj_buiten.temp, obj_buiten.rel_vocht, obj_buiten.abs_vocht, obj_munit1a.ntb, obj_buiten.enthalpie)
-        a = obj_buiten.temp
-        b = obj_buiten.luchtdruk
-        c = obj_buiten.rel_vocht
-        d = obj_buiten.abs_vocht
         tekst_bunit()
 
     End Sub

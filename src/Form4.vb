@@ -117,21 +117,10 @@ Partial Public Class Form4
     Private beschikbaar_enthalpie As Single
     Private optel_enthalpie As Single
     Private dauwpunt As Single
-    Private piet As Single
     Private tel As Single
     Private eindtemp As Single
     Private beschikbaar As Single
     Private over As Single
-
-    ''' <summary>
-    ''' These four are Double while most working values here are Single. Storing one of them into a
-    ''' Single rounds it to about 7 significant digits, and Option Strict Off lets that happen
-    ''' without a cast.
-    ''' </summary>
-    Private a As Double
-    Private b As Double
-    Private c As Double
-    Private d As Double
 
     ''' <summary>
     ''' Double, unlike dauwpunt above, which is Single. Comparing the two for equality can fail even
