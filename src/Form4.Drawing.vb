@@ -177,7 +177,6 @@ Partial Public Class Form4
     ''' background returns on its next repaint.
     ''' </summary>
     Sub wis_frame()
-        Dim l1 As New Pen(Color.Black, 2)
         Dim g As Graphics = munits.CreateGraphics()
         g.Clear(Color.White)
         g.Dispose()
