@@ -52,7 +52,7 @@ Partial Public Class Form4
             ' g/kg, with qm_toev 3, give 7 g/kg; with 1a at 6.5 the result is 0.5 g/kg.
             unit_1_cond = (qm_buit * obj_buiten.abs_vocht + qm_rec * obj_munit7b.abs_vocht) / qm_toev - obj_munit1a.abs_vocht
             ' Only this label rounds to one decimal; all other sections use two.
-            Lbl_UNIT1_Con.Text = CStr(Math.Round(unit_1_cond, 1)) & " g/kg"
+            Lbl_UNIT1_Con.Text = Math.Round(unit_1_cond, 1) & " g/kg"
         Else
             Lbl_UNIT1_Con.Visible = False
         End If
@@ -60,7 +60,7 @@ Partial Public Class Form4
         If pbx_munit2a_c.Visible = True Then
             Lbl_UNIT2a_Con.Visible = True
             unit_2a_cond = obj_munit1a.abs_vocht - obj_munit2a.abs_vocht
-            Lbl_UNIT2a_Con.Text = CStr(Math.Round(unit_2a_cond, 2)) & " g/kg"
+            Lbl_UNIT2a_Con.Text = Math.Round(unit_2a_cond, 2) & " g/kg"
         Else
             Lbl_UNIT2a_Con.Visible = False
         End If
@@ -74,15 +74,15 @@ Partial Public Class Form4
                     ' inlet.
                     unit_2b_cond = obj_munit1a.abs_vocht - obj_munit2b.abs_vocht
                     Lbl_UNIT2b_Con.Visible = True
-                    Lbl_UNIT2b_Con.Text = CStr(Math.Round(unit_2b_cond, 2)) & " g/kg"
+                    Lbl_UNIT2b_Con.Text = Math.Round(unit_2b_cond, 2) & " g/kg"
                 Case 3
                     unit_2b_cond = obj_munit1a.abs_vocht - obj_munit2b.abs_vocht
                     Lbl_UNIT2b_Con.Visible = True
-                    Lbl_UNIT2b_Con.Text = CStr(Math.Round(unit_2b_cond, 2)) & " g/kg"
+                    Lbl_UNIT2b_Con.Text = Math.Round(unit_2b_cond, 2) & " g/kg"
                 Case 5, 6, 7, 8
                     unit_2b_cond = obj_munit2a.abs_vocht - obj_munit2b.abs_vocht
                     Lbl_UNIT2b_Con.Visible = True
-                    Lbl_UNIT2b_Con.Text = CStr(Math.Round(unit_2b_cond, 2)) & " g/kg"
+                    Lbl_UNIT2b_Con.Text = Math.Round(unit_2b_cond, 2) & " g/kg"
                 Case 4
             End Select
         Else
@@ -102,7 +102,7 @@ Partial Public Class Form4
                 Case 4 : unit_3_cond = obj_munit2b.abs_vocht - obj_munit3b.abs_vocht
                 Case 5 : unit_3_cond = obj_munit2b.abs_vocht - obj_munit3b.abs_vocht
             End Select
-            Lbl_UNIT3_Con.Text = CStr(Math.Round(unit_3_cond, 2)) & " g/kg"
+            Lbl_UNIT3_Con.Text = Math.Round(unit_3_cond, 2) & " g/kg"
         Else : Lbl_UNIT3_Con.Visible = False
         End If
 
@@ -121,7 +121,7 @@ Partial Public Class Form4
                 Case 4 : unit_4_cond = obj_munit3b.abs_vocht - obj_munit4b.abs_vocht
                 Case 5 : unit_4_cond = obj_munit3b.abs_vocht - obj_munit4a.abs_vocht
             End Select
-            Lbl_UNIT4_Con.Text = CStr(Math.Round(unit_4_cond, 2)) & " g/kg"
+            Lbl_UNIT4_Con.Text = Math.Round(unit_4_cond, 2) & " g/kg"
         Else : Lbl_UNIT4_Con.Visible = False
         End If
 
@@ -130,7 +130,7 @@ Partial Public Class Form4
             Lbl_UNIT4_Con.Visible = True
             '2 samen
             unit_4_cond = obj_munit3b.abs_vocht - obj_munit4b.abs_vocht
-            Lbl_UNIT4_Con.Text = CStr(Math.Round(unit_4_cond, 2)) & " g/kg"
+            Lbl_UNIT4_Con.Text = Math.Round(unit_4_cond, 2) & " g/kg"
         End If
 
         'unit 5
@@ -142,7 +142,7 @@ Partial Public Class Form4
                 Case 4 : unit_5_cond = obj_munit4b.abs_vocht - obj_munit5b.abs_vocht
                 Case 5 : unit_5_cond = obj_munit4b.abs_vocht - obj_munit5a.abs_vocht
             End Select
-            Lbl_UNIT5_Con.Text = CStr(Math.Round(unit_5_cond, 2)) & " g/kg"
+            Lbl_UNIT5_Con.Text = Math.Round(unit_5_cond, 2) & " g/kg"
         Else : Lbl_UNIT5_Con.Visible = False
         End If
 
@@ -157,7 +157,7 @@ Partial Public Class Form4
                 Case 4 : unit_5_cond = obj_munit6a.abs_vocht - obj_munit5b.abs_vocht
                 Case 5 : unit_5_cond = obj_munit6a.abs_vocht - obj_munit5a.abs_vocht
             End Select
-            Lbl_UNIT5_Con.Text = CStr(Math.Round(unit_5_cond, 2)) & " g/kg"
+            Lbl_UNIT5_Con.Text = Math.Round(unit_5_cond, 2) & " g/kg"
         End If
 
         'unit 6 niet nodig geen condensatie.
@@ -168,7 +168,7 @@ Partial Public Class Form4
             Select Case Cbo_wtw_k.SelectedIndex
                 Case 5, 6, 7
                     unit_7a_cond = obj_munit6b.abs_vocht - obj_munit7a.abs_vocht
-                    Lbl_UNIT7a_Con.Text = CStr(Math.Round(unit_7a_cond, 2)) & " g/kg"
+                    Lbl_UNIT7a_Con.Text = Math.Round(unit_7a_cond, 2) & " g/kg"
             End Select
         Else : Lbl_UNIT7a_Con.Visible = False
         End If
@@ -179,24 +179,24 @@ Partial Public Class Form4
             Select Case Cbo_wtw_k.SelectedIndex
                 Case 0, 1, 4
                     unit_7b_cond = obj_munit6a.abs_vocht - obj_munit7b.abs_vocht
-                    Lbl_UNIT7b_Con.Text = CStr(Math.Round(unit_7b_cond, 2)) & " g/kg"
+                    Lbl_UNIT7b_Con.Text = Math.Round(unit_7b_cond, 2) & " g/kg"
                 Case 2, 3
                     unit_7a_cond = obj_munit6a.abs_vocht - obj_munit7b.abs_vocht
                     ' The recovered share is the efficiency slider, read as a percentage, of the
                     ' moisture dropped over 7b; the rest counts as condensate. Example: slider 70
                     ' and a 2.0 g/kg drop give 1.4 g/kg recovered and 0.6 g/kg in v_cond.
                     v_terug = Hsb_tw_v_rendement.Value * unit_7a_cond * 0.01
-                    lbl_v_terug.Text = CStr(Math.Round(v_terug, 2)) & " g/kg"
+                    lbl_v_terug.Text = Math.Round(v_terug, 2) & " g/kg"
                     ' v_cond is reset with the other values at the start, so when this branch
                     ' does not run the totals for indexes 2 and 3 count no 7b condensate.
                     v_cond = (100 - Hsb_tw_v_rendement.Value) * unit_7a_cond * 0.01
-                    Lbl_UNIT7b_Con.Text = CStr(Math.Round(v_cond, 2)) & " g/kg"
+                    Lbl_UNIT7b_Con.Text = Math.Round(v_cond, 2) & " g/kg"
                 Case 5
                     unit_7b_cond = obj_munit7a.abs_vocht - obj_munit7b.abs_vocht
-                    Lbl_UNIT7b_Con.Text = CStr(Math.Round(unit_7b_cond, 2)) & " g/kg"
+                    Lbl_UNIT7b_Con.Text = Math.Round(unit_7b_cond, 2) & " g/kg"
                 Case 6, 7
                     unit_7b_cond = obj_munit7a.abs_vocht - obj_munit7b.abs_vocht
-                    Lbl_UNIT7b_Con.Text = CStr(Math.Round(unit_7b_cond, 2)) & " g/kg"
+                    Lbl_UNIT7b_Con.Text = Math.Round(unit_7b_cond, 2) & " g/kg"
             End Select
         Else
             Lbl_UNIT7b_Con.Visible = False
@@ -210,7 +210,7 @@ Partial Public Class Form4
             Select Case Cbo_wtw_k.SelectedIndex
                 Case 8
                     unit_8_cond = obj_munit5b.abs_vocht - obj_munit8.abs_vocht
-                    Lbl_UNIT8_Con.Text = CStr(Math.Round(unit_8_cond, 2)) & " g/kg"
+                    Lbl_UNIT8_Con.Text = Math.Round(unit_8_cond, 2) & " g/kg"
             End Select
         Else
             Lbl_UNIT8_Con.Visible = False
@@ -372,7 +372,7 @@ Partial Public Class Form4
                 End If
 
                 If units_cond > 0 Then
-                    Lbl_UNITs_Con.Text = CStr(Math.Round(units_cond, 2)) & " g/kg"
+                    Lbl_UNITs_Con.Text = Math.Round(units_cond, 2) & " g/kg"
                     ' Drain lines from the supply-side icons all run at the height just below icon
                     ' 1, to a collector 8 px inside the right edge of munits, so they share one
                     ' horizontal line.
@@ -433,7 +433,7 @@ Partial Public Class Form4
                 units_cond = unit_1_cond + unit_2b_cond + unit_3_cond + unit_4_cond + unit_5_cond + unit_7a_cond + unit_7b_cond
 
                 If units_cond > 0 Then
-                    Lbl_UNITs_Con.Text = CStr(Math.Round(units_cond, 2)) & " g/kg"
+                    Lbl_UNITs_Con.Text = Math.Round(units_cond, 2) & " g/kg"
                     'unit1a naar 3 dus unit 1 en unit 3 is in de buurt
                     If pbx_munit1_c.Visible = True Then
                         ' The unit 1 drain goes to the level below unit 3 before running right, so
@@ -546,7 +546,7 @@ Partial Public Class Form4
                 End If
 
                 If units_cond > 0 Then
-                    Lbl_UNITs_Con.Text = CStr(Math.Round(units_cond, 2)) & " g/kg"
+                    Lbl_UNITs_Con.Text = Math.Round(units_cond, 2) & " g/kg"
 
                     x1 = pbx_munit1_c.Left
                     y1 = pbx_munit1_c.Top + pbx_munit1_c.Height + 2
@@ -619,7 +619,7 @@ Partial Public Class Form4
                 units_cond = unit_2a_cond + unit_2b_cond + unit_4_cond + unit_5_cond + unit_8_cond
 
                 If units_cond > 0 Then
-                    Lbl_UNITs_Con.Text = CStr(Math.Round(units_cond, 2)) & " g/kg"
+                    Lbl_UNITs_Con.Text = Math.Round(units_cond, 2) & " g/kg"
 
                     ' Each drain starts at the icon's right edge and runs to 20 px left of it. It
                     ' then drops to 3 px below the top of the total label, where a horizontal line

@@ -363,14 +363,14 @@ Partial Public Class Form4
             Case 0, 1, 2, 3, 5, 6, 7
                 'rendement warmtewisseling
                 wtw_rendement = Hsb_wtw_w.Value
-                lbl_wtw_waarde.Text = "wtw: " & CStr(wtw_rendement) & "%"
+                lbl_wtw_waarde.Text = "wtw: " & wtw_rendement & "%"
             Case 4, 9
                 wtw_rendement = 0
                 ' The cooling temperature is kept in tenths of a degree. Integer / Integer gives a
                 ' Double in VB, so a value of 185 gives 18.5 and shows "18.5 'C". obj_wtw_a must
                 ' be non-Nothing here, or this line throws NullReferenceException.
                 obj_wtw_a.waarde = Hsb_wtw_w_koelen.Value / 10
-                lbl_wtw_waarde.Text = CStr(Hsb_wtw_w_koelen.Value / 10) & " 'C"
+                lbl_wtw_waarde.Text = Hsb_wtw_w_koelen.Value / 10 & " 'C"
         End Select
     End Sub
 End Class
