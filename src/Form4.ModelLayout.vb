@@ -9,8 +9,6 @@ Partial Public Class Form4
     Private Sub teken_model_wtw()
         mbuitenunit.Top = 0
         mbuitenunit.Left = 4
-        mbuitenunit.Top = 0
-        mbuitenunit.Left = 4
         ' Top and Left are Integer, so these Double expressions are rounded on assignment, halves
         ' to the even number. Height 101 with a 40-high child gives 50.5 - 20 = 30.5, stored as
         ' 30.

@@ -82,7 +82,6 @@ Partial Public Class Form4
         Me.GroupBox5.Width = Me.munits.Width / 30
         Me.fra_unit1a.Width = Me.munits.Width / 16
 
-        Me.fra_unit1a.Width = Me.munits.Width / 16
         Me.fra_unit2a.Width = Me.munits.Width / 16
         Me.fra_unit2b.Width = Me.munits.Width / 16
         Me.munit3.Width = Me.munits.Width / 11
@@ -94,7 +93,6 @@ Partial Public Class Form4
         Me.fra_qm_toev.Width = Me.munits.Width / 11
         Me.fra_room.Width = Me.munits.Width / 11
         Me.fra_unit5.Width = Me.munits.Width / 16
-        Me.fra_unit6b.Width = Me.munits.Width / 16
         Me.fra_unit6b.Width = Me.munits.Width / 16
         Me.fra_unit7a.Width = Me.munits.Width / 16
         Me.fra_unit7b.Width = Me.munits.Width / 16
@@ -276,7 +274,6 @@ Partial Public Class Form4
         Lbl_UNIT_kw.Visible = False
         Lbl_UNIT_t1.Visible = False
 
-        Lbl_UNIT2b_ld.Visible = False
         lbl_qm_buit.Visible = False
         lbl_qm_buit_m3.Visible = False
         lbl_qm_buit_m3_h.Visible = False

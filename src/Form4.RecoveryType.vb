@@ -148,7 +148,6 @@ Partial Public Class Form4
                 With Hsb_wtw_w
                     .Visible = True
                     .Maximum = 100
-                    .Visible = True
                     .Value = 50
                     wtw_rendement = Hsb_wtw_w.Value
                     lbl_wtw_waarde.Text = "wtw: " & wtw_rendement & "%"
@@ -250,7 +249,6 @@ Partial Public Class Form4
                 ' mbuitenunit.Height is not set in this case, so it keeps its previous value.
                 fra_unit8.Width = 68
                 pbx_kantherm.Visible = True
-                pbx_kantherm.Visible = True
 
                 ' Value is set to 0 before sturing_kleppen, so the call sees a closed setting.
                 ' Cases 0 to 2 skip this reset and keep the previous damper position.
@@ -333,8 +331,6 @@ Partial Public Class Form4
                 ' example, Top 100 and Height 45 give 122.5, which becomes 122.
                 lbl_e_input.Top = pbx_k_wtw.Top + 0.5 * pbx_k_wtw.Height
 
-                pbx_munit2.Visible = True
-                pbx_munit7.Visible = True
                 pbx_munit2.Visible = True
                 pbx_munit7.Visible = True
                 Pbx_compressor.Visible = True
@@ -479,8 +475,6 @@ Partial Public Class Form4
                 Pbx_evaporator.Visible = True
                 pbx_munit2.Image = mverwarmen.Image
                 pbx_munit7.Image = mkoelen.Image
-                Pbx_unit2b.Visible = True
-                Pbx_unit7b.Visible = True
                 Pbx_unit2b.Image = pbx_plus.Image
                 Pbx_unit7b.Image = pbx_min.Image
 
@@ -603,7 +597,6 @@ Partial Public Class Form4
                 With Hsb_wtw_w
                     .Visible = True
                     .Maximum = 100
-                    .Visible = True
                     .Value = 50
                     wtw_rendement = Hsb_wtw_w.Value
                     lbl_wtw_waarde.Text = "wtw: " & wtw_rendement & "%"
@@ -719,7 +712,6 @@ Partial Public Class Form4
                 With Hsb_wtw_w
                     .Visible = True
                     .Maximum = 100
-                    .Visible = True
                     .Value = 50
                     wtw_rendement = Hsb_wtw_w.Value
                     lbl_wtw_waarde.Text = "wtw: " & wtw_rendement & "%"
