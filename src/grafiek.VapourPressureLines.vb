@@ -67,7 +67,7 @@ Partial Public Class grafiek
                         ' and 3. Every case that carries this test is a fine, in-between line.
                         ' Those fine lines and their labels are skipped in all other views.
                         If grafiek_keuze > 1 And grafiek_keuze < 4 Then
-                            Dim li1 As New LineObj
+                            Dim li1 As LineObj
                             ' The x positions match the humidity ratio 622 × p / (101.3 − p), with
                             ' p the vapour pressure in kPa. For example, 2 kPa gives 1244 / 99.3 ≈
                             ' 12.5, the value used at case 20. A different air pressure would
@@ -92,7 +92,7 @@ Partial Public Class grafiek
                         End If
                     Case 4
                         If grafiek_keuze > 1 And grafiek_keuze < 4 Then
-                            Dim li1 As New LineObj
+                            Dim li1 As LineObj
                             li1 = New LineObj(Color.Black, 2.5, grafiek_max, 2.5, grafiek_min)
                             li1.Location.CoordinateFrame = CoordType.AxisXYScale
                             li1.IsClippedToChartRect = True
@@ -101,7 +101,7 @@ Partial Public Class grafiek
                         End If
                     Case 6
                         If grafiek_keuze > 1 And grafiek_keuze < 4 Then
-                            Dim li2 As New LineObj
+                            Dim li2 As LineObj
                             li2 = New LineObj(Color.Black, 3.7, grafiek_max, 3.7, grafiek_min)
                             li2.Location.CoordinateFrame = CoordType.AxisXYScale
                             li2.IsClippedToChartRect = True
@@ -110,7 +110,7 @@ Partial Public Class grafiek
                         End If
                     Case 8
                         If grafiek_keuze > 1 And grafiek_keuze < 4 Then
-                            Dim li3 As New LineObj
+                            Dim li3 As LineObj
                             li3 = New LineObj(Color.Black, 5, grafiek_max, 5, grafiek_min)
                             li3.Location.CoordinateFrame = CoordType.AxisXYScale
                             li3.IsClippedToChartRect = True
@@ -120,7 +120,7 @@ Partial Public Class grafiek
                     Case 10
                         ' Whole-kPa cases (10, 20, 30 and so on) have no view test, so these lines
                         ' appear in every view, including views 1 and 4 to 9.
-                        Dim li4 As New LineObj
+                        Dim li4 As LineObj
                         li4 = New LineObj(Color.Black, 6.3, grafiek_max, 6.3, grafiek_min)
                         li4.Location.CoordinateFrame = CoordType.AxisXYScale
                         li4.IsClippedToChartRect = True
@@ -130,7 +130,7 @@ Partial Public Class grafiek
                         dampdruk_tekst(x) = New TextObj("1kPa", 6.3, grafiek_min + 3)
                     Case 12
                         If grafiek_keuze > 1 And grafiek_keuze < 4 Then
-                            Dim li5 As New LineObj
+                            Dim li5 As LineObj
                             li5 = New LineObj(Color.Black, 7.5, grafiek_max, 7.5, grafiek_min)
                             li5.Location.CoordinateFrame = CoordType.AxisXYScale
                             li5.IsClippedToChartRect = True
@@ -139,7 +139,7 @@ Partial Public Class grafiek
                         End If
                     Case 14
                         If grafiek_keuze > 1 And grafiek_keuze < 4 Then
-                            Dim li6 As New LineObj
+                            Dim li6 As LineObj
                             li6 = New LineObj(Color.Black, 8.7, grafiek_max, 8.7, grafiek_min)
                             li6.Location.CoordinateFrame = CoordType.AxisXYScale
                             li6.IsClippedToChartRect = True
@@ -148,7 +148,7 @@ Partial Public Class grafiek
                         End If
                     Case 16
                         If grafiek_keuze > 1 And grafiek_keuze < 4 Then
-                            Dim li7 As New LineObj
+                            Dim li7 As LineObj
                             li7 = New LineObj(Color.Black, 10, grafiek_max, 10, grafiek_min)
                             li7.Location.CoordinateFrame = CoordType.AxisXYScale
                             li7.IsClippedToChartRect = True
@@ -157,7 +157,7 @@ Partial Public Class grafiek
                         End If
                     Case 18
                         If grafiek_keuze > 1 And grafiek_keuze < 4 Then
-                            Dim li8 As New LineObj
+                            Dim li8 As LineObj
                             li8 = New LineObj(Color.Black, 11.2, grafiek_max, 11.2, grafiek_min)
                             li8.Location.CoordinateFrame = CoordType.AxisXYScale
                             li8.IsClippedToChartRect = True
@@ -165,7 +165,7 @@ Partial Public Class grafiek
                             dampdruk_tekst(x) = New TextObj("1.8", 11.2, grafiek_min + 3)
                         End If
                     Case 20
-                        Dim li9 As New LineObj
+                        Dim li9 As LineObj
                         li9 = New LineObj(Color.Black, 12.5, grafiek_max, 12.5, grafiek_min)
                         li9.Location.CoordinateFrame = CoordType.AxisXYScale
                         li9.IsClippedToChartRect = True
@@ -173,7 +173,7 @@ Partial Public Class grafiek
                         dampdruk_tekst(x) = New TextObj("2", 12.5, grafiek_min + 3)
                     Case 22
                         If grafiek_keuze > 1 And grafiek_keuze < 4 Then
-                            Dim li10 As New LineObj
+                            Dim li10 As LineObj
                             li10 = New LineObj(Color.Black, 13.8, grafiek_max, 13.8, grafiek_min)
                             li10.Location.CoordinateFrame = CoordType.AxisXYScale
                             li10.IsClippedToChartRect = True
@@ -182,7 +182,7 @@ Partial Public Class grafiek
                         End If
                     Case 24
                         If grafiek_keuze > 1 And grafiek_keuze < 4 Then
-                            Dim li11 As New LineObj
+                            Dim li11 As LineObj
                             li11 = New LineObj(Color.Black, 15.1, grafiek_max, 15.1, grafiek_min)
                             li11.Location.CoordinateFrame = CoordType.AxisXYScale
                             li11.IsClippedToChartRect = True
@@ -191,7 +191,7 @@ Partial Public Class grafiek
                         End If
                     Case 26
                         If grafiek_keuze > 1 And grafiek_keuze < 4 Then
-                            Dim li12 As New LineObj
+                            Dim li12 As LineObj
                             li12 = New LineObj(Color.Black, 16.4, grafiek_max, 16.4, grafiek_min)
                             li12.Location.CoordinateFrame = CoordType.AxisXYScale
                             li12.IsClippedToChartRect = True
@@ -200,7 +200,7 @@ Partial Public Class grafiek
                         End If
                     Case 28
                         If grafiek_keuze > 1 And grafiek_keuze < 4 Then
-                            Dim li13 As New LineObj
+                            Dim li13 As LineObj
                             li13 = New LineObj(Color.Black, 17.7, grafiek_max, 17.7, grafiek_min)
                             li13.Location.CoordinateFrame = CoordType.AxisXYScale
                             li13.IsClippedToChartRect = True
@@ -208,7 +208,7 @@ Partial Public Class grafiek
                             dampdruk_tekst(x) = New TextObj("2.8", 17.7, grafiek_min + 3)
                         End If
                     Case 30
-                        Dim li14 As New LineObj
+                        Dim li14 As LineObj
                         li14 = New LineObj(Color.Black, 19, grafiek_max, 19, grafiek_min)
                         li14.Location.CoordinateFrame = CoordType.AxisXYScale
                         li14.IsClippedToChartRect = True
@@ -216,7 +216,7 @@ Partial Public Class grafiek
                         dampdruk_tekst(x) = New TextObj("3", 19, grafiek_min + 3)
                     Case 32
                         If grafiek_keuze > 1 And grafiek_keuze < 4 Then
-                            Dim li15 As New LineObj
+                            Dim li15 As LineObj
                             li15 = New LineObj(Color.Black, 20.3, grafiek_max, 20.3, grafiek_min)
                             li15.Location.CoordinateFrame = CoordType.AxisXYScale
                             li15.IsClippedToChartRect = True
@@ -225,7 +225,7 @@ Partial Public Class grafiek
                         End If
                     Case 34
                         If grafiek_keuze > 1 And grafiek_keuze < 4 Then
-                            Dim li16 As New LineObj
+                            Dim li16 As LineObj
                             li16 = New LineObj(Color.Black, 21.6, grafiek_max, 21.6, grafiek_min)
                             li16.Location.CoordinateFrame = CoordType.AxisXYScale
                             li16.IsClippedToChartRect = True
@@ -234,7 +234,7 @@ Partial Public Class grafiek
                         End If
                     Case 36
                         If grafiek_keuze > 1 And grafiek_keuze < 4 Then
-                            Dim li17 As New LineObj
+                            Dim li17 As LineObj
                             li17 = New LineObj(Color.Black, 23, grafiek_max, 23, grafiek_min)
                             li17.Location.CoordinateFrame = CoordType.AxisXYScale
                             li17.IsClippedToChartRect = True
@@ -243,7 +243,7 @@ Partial Public Class grafiek
                         End If
                     Case 38
                         If grafiek_keuze > 1 And grafiek_keuze < 4 Then
-                            Dim li18 As New LineObj
+                            Dim li18 As LineObj
                             li18 = New LineObj(Color.Black, 24.3, grafiek_max, 24.3, grafiek_min)
                             li18.Location.CoordinateFrame = CoordType.AxisXYScale
                             li18.IsClippedToChartRect = True
@@ -251,7 +251,7 @@ Partial Public Class grafiek
                             dampdruk_tekst(x) = New TextObj("3.8", 24.3, grafiek_min + 3)
                         End If
                     Case 40
-                        Dim li19 As New LineObj
+                        Dim li19 As LineObj
                         li19 = New LineObj(Color.Black, 25.6, grafiek_max, 25.6, grafiek_min)
                         li19.Location.CoordinateFrame = CoordType.AxisXYScale
                         li19.IsClippedToChartRect = True
@@ -259,7 +259,7 @@ Partial Public Class grafiek
                         dampdruk_tekst(x) = New TextObj("4", 25.6, grafiek_min + 3)
                     Case 42
                         If grafiek_keuze > 1 And grafiek_keuze < 4 Then
-                            Dim li20 As New LineObj
+                            Dim li20 As LineObj
                             li20 = New LineObj(Color.Black, 26.9, grafiek_max, 26.9, grafiek_min)
                             li20.Location.CoordinateFrame = CoordType.AxisXYScale
                             li20.IsClippedToChartRect = True
@@ -268,7 +268,7 @@ Partial Public Class grafiek
                         End If
                     Case 44
                         If grafiek_keuze > 1 And grafiek_keuze < 4 Then
-                            Dim li21 As New LineObj
+                            Dim li21 As LineObj
                             li21 = New LineObj(Color.Black, 28.2, grafiek_max, 28.2, grafiek_min)
                             li21.Location.CoordinateFrame = CoordType.AxisXYScale
                             li21.IsClippedToChartRect = True
@@ -277,7 +277,7 @@ Partial Public Class grafiek
                         End If
                     Case 46
                         If grafiek_keuze > 1 And grafiek_keuze < 4 Then
-                            Dim li22 As New LineObj
+                            Dim li22 As LineObj
                             li22 = New LineObj(Color.Black, 29.6, grafiek_max, 29.6, grafiek_min)
                             li22.Location.CoordinateFrame = CoordType.AxisXYScale
                             li22.IsClippedToChartRect = True
@@ -286,7 +286,7 @@ Partial Public Class grafiek
                         End If
                     Case 48
                         If grafiek_keuze > 1 And grafiek_keuze < 4 Then
-                            Dim li23 As New LineObj
+                            Dim li23 As LineObj
                             li23 = New LineObj(Color.Black, 31, grafiek_max, 31, grafiek_min)
                             li23.Location.CoordinateFrame = CoordType.AxisXYScale
                             li23.IsClippedToChartRect = True
@@ -294,7 +294,7 @@ Partial Public Class grafiek
                             dampdruk_tekst(x) = New TextObj("4.8", 31, grafiek_min + 3)
                         End If
                     Case 50
-                        Dim li24 As New LineObj
+                        Dim li24 As LineObj
                         li24 = New LineObj(Color.Black, 32.2, grafiek_max, 32.2, grafiek_min)
                         li24.Location.CoordinateFrame = CoordType.AxisXYScale
                         li24.IsClippedToChartRect = True
@@ -302,7 +302,7 @@ Partial Public Class grafiek
                         dampdruk_tekst(x) = New TextObj("5kPa", 32.2, grafiek_min + 3)
                     Case 52
                         If grafiek_keuze > 1 And grafiek_keuze < 4 Then
-                            Dim li25 As New LineObj
+                            Dim li25 As LineObj
                             li25 = New LineObj(Color.Black, 33.7, grafiek_max, 33.7, grafiek_min)
                             li25.Location.CoordinateFrame = CoordType.AxisXYScale
                             li25.IsClippedToChartRect = True
@@ -311,7 +311,7 @@ Partial Public Class grafiek
                         End If
                     Case 54
                         If grafiek_keuze > 1 And grafiek_keuze < 4 Then
-                            Dim li26 As New LineObj
+                            Dim li26 As LineObj
                             li26 = New LineObj(Color.Black, 35.1, grafiek_max, 35.1, grafiek_min)
                             li26.Location.CoordinateFrame = CoordType.AxisXYScale
                             li26.IsClippedToChartRect = True
@@ -320,7 +320,7 @@ Partial Public Class grafiek
                         End If
                     Case 56
                         If grafiek_keuze > 1 And grafiek_keuze < 4 Then
-                            Dim li27 As New LineObj
+                            Dim li27 As LineObj
                             li27 = New LineObj(Color.Black, 36.4, grafiek_max, 36.4, grafiek_min)
                             li27.Location.CoordinateFrame = CoordType.AxisXYScale
                             li27.IsClippedToChartRect = True
@@ -329,7 +329,7 @@ Partial Public Class grafiek
                         End If
                     Case 58
                         If grafiek_keuze > 1 And grafiek_keuze < 4 Then
-                            Dim li28 As New LineObj
+                            Dim li28 As LineObj
                             li28 = New LineObj(Color.Black, 37.9, grafiek_max, 37.9, grafiek_min)
                             li28.Location.CoordinateFrame = CoordType.AxisXYScale
                             li28.IsClippedToChartRect = True
@@ -337,7 +337,7 @@ Partial Public Class grafiek
                             dampdruk_tekst(x) = New TextObj("5.8", 37.9, grafiek_min + 3)
                         End If
                     Case 60
-                        Dim li29 As New LineObj
+                        Dim li29 As LineObj
                         li29 = New LineObj(Color.Black, 39.2, grafiek_max, 39.2, grafiek_min)
                         li29.Location.CoordinateFrame = CoordType.AxisXYScale
                         li29.IsClippedToChartRect = True
@@ -345,7 +345,7 @@ Partial Public Class grafiek
                         dampdruk_tekst(x) = New TextObj("6", 39.2, grafiek_min + 3)
                     Case 62
                         If grafiek_keuze > 1 And grafiek_keuze < 4 Then
-                            Dim li30 As New LineObj
+                            Dim li30 As LineObj
                             li30 = New LineObj(Color.Black, 40.6, grafiek_max, 40.6, grafiek_min)
                             li30.Location.CoordinateFrame = CoordType.AxisXYScale
                             li30.IsClippedToChartRect = True
@@ -354,7 +354,7 @@ Partial Public Class grafiek
                         End If
                     Case 64
                         If grafiek_keuze > 1 And grafiek_keuze < 4 Then
-                            Dim li31 As New LineObj
+                            Dim li31 As LineObj
                             li31 = New LineObj(Color.Black, 42.1, grafiek_max, 42.1, grafiek_min)
                             li31.Location.CoordinateFrame = CoordType.AxisXYScale
                             li31.IsClippedToChartRect = True
@@ -363,7 +363,7 @@ Partial Public Class grafiek
                         End If
                     Case 66
                         If grafiek_keuze > 1 And grafiek_keuze < 4 Then
-                            Dim li32 As New LineObj
+                            Dim li32 As LineObj
                             li32 = New LineObj(Color.Black, 43.6, grafiek_max, 43.6, grafiek_min)
                             li32.Location.CoordinateFrame = CoordType.AxisXYScale
                             li32.IsClippedToChartRect = True
@@ -372,7 +372,7 @@ Partial Public Class grafiek
                         End If
                     Case 68
                         If grafiek_keuze > 1 And grafiek_keuze < 4 Then
-                            Dim li33 As New LineObj
+                            Dim li33 As LineObj
                             li33 = New LineObj(Color.Black, 44.8, grafiek_max, 44.8, grafiek_min)
                             li33.Location.CoordinateFrame = CoordType.AxisXYScale
                             li33.IsClippedToChartRect = True
@@ -380,7 +380,7 @@ Partial Public Class grafiek
                             dampdruk_tekst(x) = New TextObj("6.8", 44.8, grafiek_min + 3)
                         End If
                     Case 70
-                        Dim li34 As New LineObj
+                        Dim li34 As LineObj
                         li34 = New LineObj(Color.Black, 46.2, grafiek_max, 46.2, grafiek_min)
                         li34.Location.CoordinateFrame = CoordType.AxisXYScale
                         li34.IsClippedToChartRect = True
@@ -388,7 +388,7 @@ Partial Public Class grafiek
                         dampdruk_tekst(x) = New TextObj("7", 46.2, grafiek_min + 3)
                     Case 72
                         If grafiek_keuze > 1 And grafiek_keuze < 4 Then
-                            Dim li35 As New LineObj
+                            Dim li35 As LineObj
                             li35 = New LineObj(Color.Black, 47.5, grafiek_max, 47.5, grafiek_min)
                             li35.Location.CoordinateFrame = CoordType.AxisXYScale
                             li35.IsClippedToChartRect = True
@@ -397,7 +397,7 @@ Partial Public Class grafiek
                         End If
                     Case 74
                         If grafiek_keuze > 1 And grafiek_keuze < 4 Then
-                            Dim li36 As New LineObj
+                            Dim li36 As LineObj
                             li36 = New LineObj(Color.Black, 49.3, grafiek_max, 49.3, grafiek_min)
                             li36.Location.CoordinateFrame = CoordType.AxisXYScale
                             li36.IsClippedToChartRect = True
@@ -406,7 +406,7 @@ Partial Public Class grafiek
                         End If
                     Case 76
                         If grafiek_keuze > 1 And grafiek_keuze < 4 Then
-                            Dim li37 As New LineObj
+                            Dim li37 As LineObj
                             li37 = New LineObj(Color.Black, 50.6, grafiek_max, 50.6, grafiek_min)
                             li37.Location.CoordinateFrame = CoordType.AxisXYScale
                             li37.IsClippedToChartRect = True
@@ -417,7 +417,7 @@ Partial Public Class grafiek
                     ' instead of 0.2 kPa (8.4, 8.8, 9.2, 9.6 and so on), with the whole-kPa lines
                     ' in between.
                     Case 80
-                        Dim li39 As New LineObj
+                        Dim li39 As LineObj
                         li39 = New LineObj(Color.Black, 53.5, grafiek_max, 53.5, grafiek_min)
                         li39.Location.CoordinateFrame = CoordType.AxisXYScale
                         li39.IsClippedToChartRect = True
@@ -425,7 +425,7 @@ Partial Public Class grafiek
                         dampdruk_tekst(x) = New TextObj("8", 53.5, grafiek_min + 3)
                     Case 84
                         If grafiek_keuze > 1 And grafiek_keuze < 4 Then
-                            Dim li41 As New LineObj
+                            Dim li41 As LineObj
                             li41 = New LineObj(Color.Black, 56.4, grafiek_max, 56.4, grafiek_min)
                             li41.Location.CoordinateFrame = CoordType.AxisXYScale
                             li41.IsClippedToChartRect = True
@@ -434,7 +434,7 @@ Partial Public Class grafiek
                         End If
                     Case 88
                         If grafiek_keuze > 1 And grafiek_keuze < 4 Then
-                            Dim li43 As New LineObj
+                            Dim li43 As LineObj
                             li43 = New LineObj(Color.Black, 59.3, grafiek_max, 59.3, grafiek_min)
                             li43.Location.CoordinateFrame = CoordType.AxisXYScale
                             li43.IsClippedToChartRect = True
@@ -442,7 +442,7 @@ Partial Public Class grafiek
                             dampdruk_tekst(x) = New TextObj("8.8", 59.3, grafiek_min + 3)
                         End If
                     Case 90
-                        Dim li44 As New LineObj
+                        Dim li44 As LineObj
                         li44 = New LineObj(Color.Black, 61, grafiek_max, 61, grafiek_min)
                         li44.Location.CoordinateFrame = CoordType.AxisXYScale
                         li44.IsClippedToChartRect = True
@@ -450,7 +450,7 @@ Partial Public Class grafiek
                         dampdruk_tekst(x) = New TextObj("9", 61, grafiek_min + 3)
                     Case 92
                         If grafiek_keuze > 1 And grafiek_keuze < 4 Then
-                            Dim li45 As New LineObj
+                            Dim li45 As LineObj
                             li45 = New LineObj(Color.Black, 62.2, grafiek_max, 62.2, grafiek_min)
                             li45.Location.CoordinateFrame = CoordType.AxisXYScale
                             li45.IsClippedToChartRect = True
@@ -459,7 +459,7 @@ Partial Public Class grafiek
                         End If
                     Case 96
                         If grafiek_keuze > 1 And grafiek_keuze < 4 Then
-                            Dim li46 As New LineObj
+                            Dim li46 As LineObj
                             li46 = New LineObj(Color.Black, 65.2, grafiek_max, 65.2, grafiek_min)
                             li46.Location.CoordinateFrame = CoordType.AxisXYScale
                             li46.IsClippedToChartRect = True
@@ -467,7 +467,7 @@ Partial Public Class grafiek
                             dampdruk_tekst(x) = New TextObj("9.6", 65.2, grafiek_min + 3)
                         End If
                     Case 100
-                        Dim li47 As New LineObj
+                        Dim li47 As LineObj
                         li47 = New LineObj(Color.Black, 68.4, grafiek_max, 68.4, grafiek_min)
                         li47.Location.CoordinateFrame = CoordType.AxisXYScale
                         li47.IsClippedToChartRect = True
@@ -475,7 +475,7 @@ Partial Public Class grafiek
                         dampdruk_tekst(x) = New TextObj("10kPa", 68.4, grafiek_min + 3)
                     Case 104
                         If grafiek_keuze > 1 And grafiek_keuze < 4 Then
-                            Dim li48 As New LineObj
+                            Dim li48 As LineObj
                             li48 = New LineObj(Color.Black, 71.1, grafiek_max, 71.1, grafiek_min)
                             li48.Location.CoordinateFrame = CoordType.AxisXYScale
                             li48.IsClippedToChartRect = True
@@ -484,7 +484,7 @@ Partial Public Class grafiek
                         End If
                     Case 108
                         If grafiek_keuze > 1 And grafiek_keuze < 4 Then
-                            Dim li49 As New LineObj
+                            Dim li49 As LineObj
                             li49 = New LineObj(Color.Black, 74.4, grafiek_max, 74.4, grafiek_min)
                             li49.Location.CoordinateFrame = CoordType.AxisXYScale
                             li49.IsClippedToChartRect = True
@@ -492,7 +492,7 @@ Partial Public Class grafiek
                             dampdruk_tekst(x) = New TextObj("10.8", 74.4, grafiek_min + 3)
                         End If
                     Case 110
-                        Dim li50 As New LineObj
+                        Dim li50 As LineObj
                         li50 = New LineObj(Color.Black, 76, grafiek_max, 76, grafiek_min)
                         li50.Location.CoordinateFrame = CoordType.AxisXYScale
                         li50.IsClippedToChartRect = True
@@ -500,7 +500,7 @@ Partial Public Class grafiek
                         dampdruk_tekst(x) = New TextObj("11", 76, grafiek_min + 3)
                     Case 112
                         If grafiek_keuze > 1 And grafiek_keuze < 4 Then
-                            Dim li51 As New LineObj
+                            Dim li51 As LineObj
                             li51 = New LineObj(Color.Black, 77.5, grafiek_max, 77.5, grafiek_min)
                             li51.Location.CoordinateFrame = CoordType.AxisXYScale
                             li51.IsClippedToChartRect = True
@@ -509,7 +509,7 @@ Partial Public Class grafiek
                         End If
                     Case 116
                         If grafiek_keuze > 1 And grafiek_keuze < 4 Then
-                            Dim li52 As New LineObj
+                            Dim li52 As LineObj
                             li52 = New LineObj(Color.Black, 80.7, grafiek_max, 80.7, grafiek_min)
                             li52.Location.CoordinateFrame = CoordType.AxisXYScale
                             li52.IsClippedToChartRect = True
@@ -517,7 +517,7 @@ Partial Public Class grafiek
                             dampdruk_tekst(x) = New TextObj("11.6", 80.7, grafiek_min + 3)
                         End If
                     Case 120
-                        Dim li53 As New LineObj
+                        Dim li53 As LineObj
                         li53 = New LineObj(Color.Black, 83.9, grafiek_max, 83.9, grafiek_min)
                         li53.Location.CoordinateFrame = CoordType.AxisXYScale
                         li53.IsClippedToChartRect = True
@@ -525,7 +525,7 @@ Partial Public Class grafiek
                         dampdruk_tekst(x) = New TextObj("12", 83.9, grafiek_min + 3)
                     Case 124
                         If grafiek_keuze > 1 And grafiek_keuze < 4 Then
-                            Dim li54 As New LineObj
+                            Dim li54 As LineObj
                             li54 = New LineObj(Color.Black, 86.8, grafiek_max, 86.8, grafiek_min)
                             li54.Location.CoordinateFrame = CoordType.AxisXYScale
                             li54.IsClippedToChartRect = True
@@ -534,7 +534,7 @@ Partial Public Class grafiek
                         End If
                     Case 128
                         If grafiek_keuze > 1 And grafiek_keuze < 4 Then
-                            Dim li55 As New LineObj
+                            Dim li55 As LineObj
                             li55 = New LineObj(Color.Black, 90, grafiek_max, 90, grafiek_min)
                             li55.Location.CoordinateFrame = CoordType.AxisXYScale
                             li55.IsClippedToChartRect = True
@@ -542,7 +542,7 @@ Partial Public Class grafiek
                             dampdruk_tekst(x) = New TextObj("12.8", 90, grafiek_min + 3)
                         End If
                     Case 130
-                        Dim li55a As New LineObj
+                        Dim li55a As LineObj
                         li55a = New LineObj(Color.Black, 91.6, grafiek_max, 91.6, grafiek_min)
                         li55a.Location.CoordinateFrame = CoordType.AxisXYScale
                         li55a.IsClippedToChartRect = True
@@ -550,7 +550,7 @@ Partial Public Class grafiek
                         dampdruk_tekst(x) = New TextObj("13", 91.6, grafiek_min + 3)
                     Case 132
                         If grafiek_keuze > 1 And grafiek_keuze < 4 Then
-                            Dim li55b As New LineObj
+                            Dim li55b As LineObj
                             li55b = New LineObj(Color.Black, 93.3, grafiek_max, 93.3, grafiek_min)
                             li55b.Location.CoordinateFrame = CoordType.AxisXYScale
                             li55b.IsClippedToChartRect = True
@@ -559,7 +559,7 @@ Partial Public Class grafiek
                         End If
                     Case 136
                         If grafiek_keuze > 1 And grafiek_keuze < 4 Then
-                            Dim li55c As New LineObj
+                            Dim li55c As LineObj
                             li55c = New LineObj(Color.Black, 96.6, grafiek_max, 96.6, grafiek_min)
                             li55c.Location.CoordinateFrame = CoordType.AxisXYScale
                             li55c.IsClippedToChartRect = True
@@ -567,7 +567,7 @@ Partial Public Class grafiek
                             dampdruk_tekst(x) = New TextObj("13.6", 96.6, grafiek_min + 3)
                         End If
                     Case 140
-                        Dim li55d As New LineObj
+                        Dim li55d As LineObj
                         li55d = New LineObj(Color.Black, 100, grafiek_max, 100, grafiek_min)
                         li55d.Location.CoordinateFrame = CoordType.AxisXYScale
                         li55d.IsClippedToChartRect = True
@@ -575,7 +575,7 @@ Partial Public Class grafiek
                         dampdruk_tekst(x) = New TextObj("14", 100, grafiek_min + 3)
                     Case 144
                         If grafiek_keuze > 1 And grafiek_keuze < 4 Then
-                            Dim li55e As New LineObj
+                            Dim li55e As LineObj
                             li55e = New LineObj(Color.Black, 103, grafiek_max, 103, grafiek_min)
                             li55e.Location.CoordinateFrame = CoordType.AxisXYScale
                             li55e.IsClippedToChartRect = True
@@ -584,7 +584,7 @@ Partial Public Class grafiek
                         End If
                     Case 148
                         If grafiek_keuze > 1 And grafiek_keuze < 4 Then
-                            Dim li56 As New LineObj
+                            Dim li56 As LineObj
                             li56 = New LineObj(Color.Black, 106.4, grafiek_max, 106.4, grafiek_min)
                             li56.Location.CoordinateFrame = CoordType.AxisXYScale
                             li56.IsClippedToChartRect = True
@@ -592,7 +592,7 @@ Partial Public Class grafiek
                             dampdruk_tekst(x) = New TextObj("14.8", 106.4, grafiek_min + 3)
                         End If
                     Case 150
-                        Dim li57 As New LineObj
+                        Dim li57 As LineObj
                         li57 = New LineObj(Color.Black, 108, grafiek_max, 108, grafiek_min)
                         li57.Location.CoordinateFrame = CoordType.AxisXYScale
                         li57.IsClippedToChartRect = True
@@ -600,7 +600,7 @@ Partial Public Class grafiek
                         dampdruk_tekst(x) = New TextObj("15", 108, grafiek_min + 3)
                     Case 152
                         If grafiek_keuze > 1 And grafiek_keuze < 4 Then
-                            Dim li58 As New LineObj
+                            Dim li58 As LineObj
                             li58 = New LineObj(Color.Black, 110, grafiek_max, 110, grafiek_min)
                             li58.Location.CoordinateFrame = CoordType.AxisXYScale
                             li58.IsClippedToChartRect = True
@@ -609,7 +609,7 @@ Partial Public Class grafiek
                         End If
                     Case 156
                         If grafiek_keuze > 1 And grafiek_keuze < 4 Then
-                            Dim li59 As New LineObj
+                            Dim li59 As LineObj
                             li59 = New LineObj(Color.Black, 113.3, grafiek_max, 113.3, grafiek_min)
                             li59.Location.CoordinateFrame = CoordType.AxisXYScale
                             li59.IsClippedToChartRect = True
@@ -617,7 +617,7 @@ Partial Public Class grafiek
                             dampdruk_tekst(x) = New TextObj("15.6", 113.3, grafiek_min + 3)
                         End If
                     Case 160
-                        Dim li60 As New LineObj
+                        Dim li60 As LineObj
                         li60 = New LineObj(Color.Black, 117.3, grafiek_max, 117.3, grafiek_min)
                         li60.Location.CoordinateFrame = CoordType.AxisXYScale
                         li60.IsClippedToChartRect = True
@@ -625,7 +625,7 @@ Partial Public Class grafiek
                         dampdruk_tekst(x) = New TextObj("16", 117.3, grafiek_min + 3)
                     Case 164
                         If grafiek_keuze > 1 And grafiek_keuze < 4 Then
-                            Dim li61 As New LineObj
+                            Dim li61 As LineObj
                             li61 = New LineObj(Color.Black, 120.6, grafiek_max, 120.6, grafiek_min)
                             li61.Location.CoordinateFrame = CoordType.AxisXYScale
                             li61.IsClippedToChartRect = True
@@ -634,7 +634,7 @@ Partial Public Class grafiek
                         End If
                     Case 168
                         If grafiek_keuze > 1 And grafiek_keuze < 4 Then
-                            Dim li62 As New LineObj
+                            Dim li62 As LineObj
                             li62 = New LineObj(Color.Black, 124, grafiek_max, 124, grafiek_min)
                             li62.Location.CoordinateFrame = CoordType.AxisXYScale
                             li62.IsClippedToChartRect = True
@@ -642,7 +642,7 @@ Partial Public Class grafiek
                             dampdruk_tekst(x) = New TextObj("16.8", 124, grafiek_min + 3)
                         End If
                     Case 170
-                        Dim li63 As New LineObj
+                        Dim li63 As LineObj
                         li63 = New LineObj(Color.Black, 125.8, grafiek_max, 125.8, grafiek_min)
                         li63.Location.CoordinateFrame = CoordType.AxisXYScale
                         li63.IsClippedToChartRect = True
@@ -650,7 +650,7 @@ Partial Public Class grafiek
                         dampdruk_tekst(x) = New TextObj("17", 125.8, grafiek_min + 3)
                     Case 172
                         If grafiek_keuze > 1 And grafiek_keuze < 4 Then
-                            Dim li64 As New LineObj
+                            Dim li64 As LineObj
                             li64 = New LineObj(Color.Black, 127.3, grafiek_max, 127.3, grafiek_min)
                             li64.Location.CoordinateFrame = CoordType.AxisXYScale
                             li64.IsClippedToChartRect = True
@@ -659,7 +659,7 @@ Partial Public Class grafiek
                         End If
                     Case 176
                         If grafiek_keuze > 1 And grafiek_keuze < 4 Then
-                            Dim li65 As New LineObj
+                            Dim li65 As LineObj
                             li65 = New LineObj(Color.Black, 131, grafiek_max, 131, grafiek_min)
                             li65.Location.CoordinateFrame = CoordType.AxisXYScale
                             li65.IsClippedToChartRect = True
@@ -669,7 +669,7 @@ Partial Public Class grafiek
                     ' 18 kPa, at x position 134.4, is the last line. Values of x from 181 to 200
                     ' match no case.
                     Case 180
-                        Dim li66 As New LineObj
+                        Dim li66 As LineObj
                         li66 = New LineObj(Color.Black, 134.4, grafiek_max, 134.4, grafiek_min)
                         li66.Location.CoordinateFrame = CoordType.AxisXYScale
                         li66.IsClippedToChartRect = True
