@@ -70,11 +70,6 @@ Partial Public Class Form4
             teken_kleppen1(x1 - 3, y1, x2, y2)
             teken_kleppen2(x1 - 3, y1, x2, y2)
 
-            oud_x1 = x1
-            oud_y1 = y1
-            oud_x2 = x2
-            oud_y2 = y2
-
             t = t + 1
         Loop
 
@@ -107,11 +102,6 @@ Partial Public Class Form4
 
 
             teken_kleppen3(x1, y1, x2, y2)
-
-            oud_x1 = x1
-            oud_y1 = y1
-            oud_x2 = x2
-            oud_y2 = y2
 
             t = t + 1
         Loop

@@ -105,10 +105,6 @@ Partial Public Class Form4
     Private y1 As Single
     Private x2 As Single
     Private y2 As Single
-    Private oud_x1 As Single
-    Private oud_y1 As Single
-    Private oud_x2 As Single
-    Private oud_y2 As Single
     ''' <summary>
     ''' Starts at 0 for every new form instance. No other initial value is set here.
     ''' </summary>
