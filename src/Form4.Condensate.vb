@@ -718,13 +718,13 @@ Partial Public Class Form4
                 End If
         End Select
 
-        ' sturing_kleppen runs when teller3 reaches 3, and the counter then restarts at 0. With
-        ' teller3 starting at 0, the dampers update on every fourth tick.
-        If teller3 = 3 Then
+        ' sturing_kleppen runs when teller_kleppen reaches 3, and the counter then restarts at 0.
+        ' With teller_kleppen starting at 0, the dampers update on every fourth tick.
+        If teller_kleppen = 3 Then
             sturing_kleppen()
-            teller3 = 0
+            teller_kleppen = 0
         Else
-            teller3 = teller3 + 1
+            teller_kleppen = teller_kleppen + 1
         End If
 
     End Sub

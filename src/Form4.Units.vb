@@ -35,7 +35,7 @@ Partial Public Class Form4
     ''' Bounds are inclusive, giving 12 rows (0–11) by 5 columns (0–4).
     ''' </summary>
     Public org(11, 4) As Object
-    Private teller3 As Short = 0
+    Private teller_kleppen As Short = 0
 
     Public Sub New()
         InitializeComponent()
